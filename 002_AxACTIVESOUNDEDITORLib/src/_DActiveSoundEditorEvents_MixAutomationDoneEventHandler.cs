@@ -1,0 +1,7 @@
+namespace AxACTIVESOUNDEDITORLib
+{
+	/// <summary>
+	/// Handler for mix automation completion.
+	/// </summary>
+	public delegate void _DActiveSoundEditorEvents_MixAutomationDoneEventHandler(object sender, _DActiveSoundEditorEvents_MixAutomationDoneEvent e);
+}

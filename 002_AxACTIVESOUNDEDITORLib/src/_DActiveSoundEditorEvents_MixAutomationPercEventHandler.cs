@@ -1,0 +1,7 @@
+namespace AxACTIVESOUNDEDITORLib
+{
+	/// <summary>
+	/// Handler for mix automation progress.
+	/// </summary>
+	public delegate void _DActiveSoundEditorEvents_MixAutomationPercEventHandler(object sender, _DActiveSoundEditorEvents_MixAutomationPercEvent e);
+}

@@ -1,0 +1,7 @@
+namespace AxACTIVESOUNDEDITORLib
+{
+	/// <summary>
+	/// Handler for export completion.
+	/// </summary>
+	public delegate void _DActiveSoundEditorEvents_SoundExportDoneEventHandler(object sender, _DActiveSoundEditorEvents_SoundExportDoneEvent e);
+}

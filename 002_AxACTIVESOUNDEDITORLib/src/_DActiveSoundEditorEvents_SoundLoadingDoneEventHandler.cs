@@ -1,0 +1,7 @@
+namespace AxACTIVESOUNDEDITORLib
+{
+	/// <summary>
+	/// Handler for loading completion.
+	/// </summary>
+	public delegate void _DActiveSoundEditorEvents_SoundLoadingDoneEventHandler(object sender, _DActiveSoundEditorEvents_SoundLoadingDoneEvent e);
+}

@@ -1,0 +1,7 @@
+namespace AxACTIVESOUNDEDITORLib
+{
+	/// <summary>
+	/// Handler for analyzer mouse actions.
+	/// </summary>
+	public delegate void _DActiveSoundEditorEvents_WaveAnalyzerMouseActionEventHandler(object sender, _DActiveSoundEditorEvents_WaveAnalyzerMouseActionEvent e);
+}
