@@ -488,4 +488,88 @@ Partial Public Class frmMain
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Rebuilds the MP3 CBR, VBR minimum and VBR maximum lists from the selected sample-rate
+    ''' index and channel index. Each list is highest-first and matches, entry for entry, the
+    ''' index-to-kbps tables in SaveAsMP3. The VBR lists equal the CBR list except at 8,000 Hz
+    ''' stereo, where SaveAsMP3 has no 40 kbps entry for VBR.
+    ''' </summary>
+    Private Sub setMP3Bitrate()
+        Dim strCBR() As String = New String() {}
+        Dim strVBR() As String
+
+        Select Case cboMP3SampleRate.SelectedIndex
+            Case 0
+                If cboMP3Channels.SelectedIndex = 0 Then
+                    strCBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps"}
+                Else
+                    strCBR = New String() {"320 kbps", "256 kbps", "224 kbps", "192 kbps", "160 kbps", "128 kbps", "112 kbps"}
+                End If
+            Case 1
+                If cboMP3Channels.SelectedIndex = 0 Then
+                    strCBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps"}
+                Else
+                    strCBR = New String() {"320 kbps", "256 kbps", "224 kbps", "192 kbps", "160 kbps", "128 kbps", "112 kbps", "96 kbps"}
+                End If
+            Case 2
+                If cboMP3Channels.SelectedIndex = 0 Then
+                    strCBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps", "56 kbps", "48 kbps"}
+                Else
+                    strCBR = New String() {"320 kbps", "256 kbps", "224 kbps", "192 kbps", "160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps"}
+                End If
+            Case 3
+                If cboMP3Channels.SelectedIndex = 0 Then
+                    strCBR = New String() {"80 kbps", "64 kbps", "56 kbps", "48 kbps", "40 kbps"}
+                Else
+                    strCBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps", "56 kbps"}
+                End If
+            Case 4
+                If cboMP3Channels.SelectedIndex = 0 Then
+                    strCBR = New String() {"80 kbps", "64 kbps", "56 kbps", "48 kbps", "40 kbps", "32 kbps"}
+                Else
+                    strCBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps", "56 kbps", "48 kbps"}
+                End If
+            Case 5, 6, 7
+                If cboMP3Channels.SelectedIndex = 0 Then
+                    strCBR = New String() {"80 kbps", "64 kbps", "56 kbps", "48 kbps", "40 kbps", "32 kbps", "24 kbps"}
+                Else
+                    strCBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps", "56 kbps", "48 kbps", "40 kbps", "32 kbps"}
+                End If
+            Case 8
+                If cboMP3Channels.SelectedIndex = 0 Then
+                    strCBR = New String() {"80 kbps", "64 kbps", "56 kbps", "48 kbps", "40 kbps", "32 kbps", "24 kbps", "16 kbps"}
+                Else
+                    strCBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps", "56 kbps", "48 kbps", "40 kbps", "32 kbps", "24 kbps", "16 kbps"}
+                End If
+        End Select
+
+        strVBR = strCBR
+        If cboMP3SampleRate.SelectedIndex = 8 And cboMP3Channels.SelectedIndex <> 0 Then
+            strVBR = New String() {"160 kbps", "128 kbps", "112 kbps", "96 kbps", "80 kbps", "64 kbps", "56 kbps", "48 kbps", "32 kbps", "24 kbps", "16 kbps"}
+        End If
+
+        ' The maximum list is refilled before the minimum is cleared, so the VBR handlers never
+        ' see both lists at -1 while the maximum is empty (their reset selects maximum index 0).
+        cboMP3CBR.Items.Clear()
+        For Each strItem As String In strCBR
+            cboMP3CBR.Items.Add(strItem)
+        Next
+        cboMP3VBRMax.Items.Clear()
+        For Each strItem As String In strVBR
+            cboMP3VBRMax.Items.Add(strItem)
+        Next
+        cboMP3VBRMin.Items.Clear()
+        For Each strItem As String In strVBR
+            cboMP3VBRMin.Items.Add(strItem)
+        Next
+
+        ' An index outside 0 to 8 leaves the lists empty, and index 0 cannot be selected then.
+        ' The minimum goes to the last item before the maximum goes to 0, as in the VBR reset.
+        If strCBR.Length > 0 Then
+            cboMP3CBR.SelectedIndex = 0
+            cboMP3VBRMin.SelectedIndex = cboMP3VBRMin.Items.Count - 1
+            cboMP3VBRMax.SelectedIndex = 0
+        End If
+    End Sub
+
 End Class

@@ -1,0 +1,64 @@
+// Stand-in for the licence control's ActiveX wrapper, which this project does not have.
+// It is a licence check that never passes: every copy is "Not Registered", it has no key and
+// no registration number, and it counts the free conversions down in its own file in the
+// folder given by SetPath. Nothing in it raises the count.
+using System;
+using System.ComponentModel;
+using System.IO;
+using System.Windows.Forms;
+
+namespace AxVBOLock
+{
+    public class AxLockIt : Control, ISupportInitialize
+    {
+        const int FreeUses = 30;
+        const string UsesFile = "uses.dat";
+        string path = "";
+
+        public AxHost.State OcxState { get; set; }
+        public bool Hidden { get; set; }
+
+        public void BeginInit() { }
+        public void EndInit() { }
+
+        public void SetPath(string folder)
+        {
+            path = folder;
+        }
+
+        /// <summary>Each check uses up one free conversion; the count stops at zero.</summary>
+        public int GetTrialStatus()
+        {
+            int left = NumUses;
+            if (left > 0)
+            {
+                Directory.CreateDirectory(path);
+                File.WriteAllText(Path.Combine(path, UsesFile), (left - 1).ToString());
+            }
+            return 0;
+        }
+
+        public string GetUserName()
+        {
+            return "Not Registered";
+        }
+
+        public string GetRegNumber()
+        {
+            return "";
+        }
+
+        /// <summary>The free conversions left: the number in the file (never above the full count; none if unreadable), or the full count where no file is kept yet.</summary>
+        public int NumUses
+        {
+            get
+            {
+                string file = Path.Combine(path, UsesFile);
+                int left;
+                if (!File.Exists(file)) return FreeUses;
+                if (!int.TryParse(File.ReadAllText(file).Trim(), out left)) return 0;
+                return Math.Max(0, Math.Min(left, FreeUses));
+            }
+        }
+    }
+}
