@@ -739,8 +739,8 @@ namespace AxAMP3DJLib {
         internal void RaiseOnCastingPlayerDone(object sender, _DAmp3djEvents_CastingPlayerDoneEvent e) {
             // The null check keeps an event that nobody listens to from throwing. The same pattern
             // repeats in every Raise method below.
-            if ((this.a != null)) {
-                this.a(sender, e);
+            if ((this.castingPlayerDoneHandler != null)) {
+                this.castingPlayerDoneHandler(sender, e);
             }
         }
         
@@ -748,8 +748,8 @@ namespace AxAMP3DJLib {
         /// Same forwarding rule as above, for the stream mixer start event.
         /// </summary>
         internal void RaiseOnCastingStreamMixerStart(object sender, _DAmp3djEvents_CastingStreamMixerStartEvent e) {
-            if ((this.b != null)) {
-                this.b(sender, e);
+            if ((this.castingStreamMixerStartHandler != null)) {
+                this.castingStreamMixerStartHandler(sender, e);
             }
         }
         
@@ -757,8 +757,8 @@ namespace AxAMP3DJLib {
         /// Same forwarding rule, for the stream mixer stop event.
         /// </summary>
         internal void RaiseOnCastingStreamMixerStop(object sender, _DAmp3djEvents_CastingStreamMixerStopEvent e) {
-            if ((this.c != null)) {
-                this.c(sender, e);
+            if ((this.castingStreamMixerStopHandler != null)) {
+                this.castingStreamMixerStopHandler(sender, e);
             }
         }
         
@@ -766,8 +766,8 @@ namespace AxAMP3DJLib {
         /// Same forwarding rule, for the volume automation point event.
         /// </summary>
         internal void RaiseOnVolumeAutomationPointReached(object sender, _DAmp3djEvents_VolumeAutomationPointReachedEvent e) {
-            if ((this.d != null)) {
-                this.d(sender, e);
+            if ((this.volumeAutomationPointReachedHandler != null)) {
+                this.volumeAutomationPointReachedHandler(sender, e);
             }
         }
         
@@ -775,8 +775,8 @@ namespace AxAMP3DJLib {
         /// Same forwarding rule, for the volume automation loaded event.
         /// </summary>
         internal void RaiseOnVolumeAutomationLoaded(object sender, _DAmp3djEvents_VolumeAutomationLoadedEvent e) {
-            if ((this.f != null)) {
-                this.f(sender, e);
+            if ((this.volumeAutomationLoadedHandler != null)) {
+                this.volumeAutomationLoadedHandler(sender, e);
             }
         }
         
@@ -784,8 +784,8 @@ namespace AxAMP3DJLib {
         /// Same forwarding rule, for the volume curve designer event.
         /// </summary>
         internal void RaiseOnVolumeCurveDesignerChanged(object sender, _DAmp3djEvents_VolumeCurveDesignerChangedEvent e) {
-            if ((this.g != null)) {
-                this.g(sender, e);
+            if ((this.volumeCurveDesignerChangedHandler != null)) {
+                this.volumeCurveDesignerChangedHandler(sender, e);
             }
         }
         
@@ -793,8 +793,8 @@ namespace AxAMP3DJLib {
         /// Same forwarding rule, for the lyrics available event.
         /// </summary>
         internal void RaiseOnSoundLyricsAvailable(object sender, _DAmp3djEvents_SoundLyricsAvailableEvent e) {
-            if ((this.h != null)) {
-                this.h(sender, e);
+            if ((this.soundLyricsAvailableHandler != null)) {
+                this.soundLyricsAvailableHandler(sender, e);
             }
         }
     }

@@ -43,6 +43,7 @@ namespace AxAMP3DJLib
 		private _DAmp3djEvents_StreamQueueStalledEventHandler streamQueueStalledHandler;
 		private _DAmp3djEvents_PlaylistSoundLoadedEventHandler playlistSoundLoadedHandler;
 		private _DAmp3djEvents_WmaNetworkClientConnectEventHandler wmaNetworkClientConnectHandler;
+#if DUPLICATE
 		private _DAmp3djEvents_AudioExtractFromVideoStartEventHandler audioExtractFromVideoStartHandler;
 		private _DAmp3djEvents_AudioExtractFromVideoPercEventHandler audioExtractFromVideoPercHandler;
 		private _DAmp3djEvents_AudioExtractFromVideoDoneEventHandler audioExtractFromVideoDoneHandler;
@@ -119,6 +120,7 @@ namespace AxAMP3DJLib
 		private _DAmp3djEvents_CuePointsLoadedEventHandler cuePointsLoadedHandler;
 		private _DAmp3djEvents_CastingPlayerStartEventHandler castingPlayerStartHandler;
 		private _DAmp3djEvents_CastingPlayerPercEventHandler castingPlayerPercHandler;
+#endif
 
 		/// <summary>
 		/// The GUID passed to the base constructor must match the ClsidAttribute on the class,

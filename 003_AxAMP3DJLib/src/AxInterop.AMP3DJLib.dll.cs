@@ -8,9 +8,11 @@ namespace AxAMP3DJLib
     using AMP3DJLib;
     
     
+#if DUPLICATE
     [System.ComponentModel.DesignTimeVisibleAttribute(true)]
     [System.ComponentModel.DefaultEventAttribute("SoundDone")]
     [System.Windows.Forms.AxHost.ClsidAttribute("{6f714d46-e4ef-11d4-93ef-00d0d7032099}")]
+#endif
     public partial class AxAmp3dj : System.Windows.Forms.AxHost
     {
         // Metodi di invocazione per eventi generati su un controllo ActiveX
@@ -18,12 +20,12 @@ namespace AxAMP3DJLib
         {
             // Does nothing when no handler is subscribed. The handlers run synchronously on the
             // calling thread, in the order they were added, before this method returns.
-            if ((this.OnWaveAnalysisDone != null))
+            if ((this.waveAnalysisDoneHandler != null))
             {
                 // If a handler throws, the exception goes back to the caller and the handlers
                 // after it do not run. All handlers get the same event object, so a change one
                 // handler makes to its public fields is seen by the handlers after it.
-                this.OnWaveAnalysisDone(sender, e);
+                this.waveAnalysisDoneHandler(sender, e);
             }
         }
         
@@ -33,9 +35,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnStreamQueueStalled(object sender, _DAmp3djEvents_StreamQueueStalledEvent e)
         {
-            if ((this.OnStreamQueueStalled != null))
+            if ((this.streamQueueStalledHandler != null))
             {
-                this.OnStreamQueueStalled(sender, e);
+                this.streamQueueStalledHandler(sender, e);
             }
         }
         
@@ -45,9 +47,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnPlaylistSoundLoaded(object sender, _DAmp3djEvents_PlaylistSoundLoadedEvent e)
         {
-            if ((this.OnPlaylistSoundLoaded != null))
+            if ((this.playlistSoundLoadedHandler != null))
             {
-                this.OnPlaylistSoundLoaded(sender, e);
+                this.playlistSoundLoadedHandler(sender, e);
             }
         }
         
@@ -57,9 +59,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnWmaNetworkClientConnect(object sender, _DAmp3djEvents_WmaNetworkClientConnectEvent e)
         {
-            if ((this.OnWmaNetworkClientConnect != null))
+            if ((this.wmaNetworkClientConnectHandler != null))
             {
-                this.OnWmaNetworkClientConnect(sender, e);
+                this.wmaNetworkClientConnectHandler(sender, e);
             }
         }
         
@@ -70,9 +72,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnAudioExtractFromVideoStart(object sender, _DAmp3djEvents_AudioExtractFromVideoStartEvent e)
         {
-            if ((this.OnAudioExtractFromVideoStart != null))
+            if ((this.AudioExtractFromVideoStart != null))
             {
-                this.OnAudioExtractFromVideoStart(sender, e);
+                this.AudioExtractFromVideoStart(sender, e);
             }
         }
         
@@ -82,9 +84,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnAudioExtractFromVideoPerc(object sender, _DAmp3djEvents_AudioExtractFromVideoPercEvent e)
         {
-            if ((this.OnAudioExtractFromVideoPerc != null))
+            if ((this.AudioExtractFromVideoPerc != null))
             {
-                this.OnAudioExtractFromVideoPerc(sender, e);
+                this.AudioExtractFromVideoPerc(sender, e);
             }
         }
         
@@ -94,9 +96,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnAudioExtractFromVideoDone(object sender, _DAmp3djEvents_AudioExtractFromVideoDoneEvent e)
         {
-            if ((this.OnAudioExtractFromVideoDone != null))
+            if ((this.AudioExtractFromVideoDone != null))
             {
-                this.OnAudioExtractFromVideoDone(sender, e);
+                this.AudioExtractFromVideoDone(sender, e);
             }
         }
         
@@ -106,17 +108,17 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnDownloadPercentage(object sender, _DAmp3djEvents_DownloadPercentageEvent e)
         {
-            if ((this.OnDownloadPercentage != null))
+            if ((this.DownloadPercentage != null))
             {
-                this.OnDownloadPercentage(sender, e);
+                this.DownloadPercentage(sender, e);
             }
         }
         
         internal void RaiseOnStreamConnecting(object sender, _DAmp3djEvents_StreamConnectingEvent e)
         {
-            if ((this.OnStreamConnecting != null))
+            if ((this.StreamConnecting != null))
             {
-                this.OnStreamConnecting(sender, e);
+                this.StreamConnecting(sender, e);
             }
         }
         
@@ -125,9 +127,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnStreamLoadedFromInetPlaylist(object sender, _DAmp3djEvents_StreamLoadedFromInetPlaylistEvent e)
         {
-            if ((this.OnStreamLoadedFromInetPlaylist != null))
+            if ((this.StreamLoadedFromInetPlaylist != null))
             {
-                this.OnStreamLoadedFromInetPlaylist(sender, e);
+                this.StreamLoadedFromInetPlaylist(sender, e);
             }
         }
         
@@ -137,49 +139,49 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnSoundDone(object sender, _DAmp3djEvents_SoundDoneEvent e)
         {
-            if ((this.OnSoundDone != null))
+            if ((this.SoundDone != null))
             {
-                this.OnSoundDone(sender, e);
+                this.SoundDone(sender, e);
             }
         }
         
         internal void RaiseOnSoundPlaying(object sender, _DAmp3djEvents_SoundPlayingEvent e)
         {
-            if ((this.OnSoundPlaying != null))
+            if ((this.SoundPlaying != null))
             {
-                this.OnSoundPlaying(sender, e);
+                this.SoundPlaying(sender, e);
             }
         }
         
         internal void RaiseOnSoundPaused(object sender, _DAmp3djEvents_SoundPausedEvent e)
         {
-            if ((this.OnSoundPaused != null))
+            if ((this.SoundPaused != null))
             {
-                this.OnSoundPaused(sender, e);
+                this.SoundPaused(sender, e);
             }
         }
         
         internal void RaiseOnSoundStopped(object sender, _DAmp3djEvents_SoundStoppedEvent e)
         {
-            if ((this.OnSoundStopped != null))
+            if ((this.SoundStopped != null))
             {
-                this.OnSoundStopped(sender, e);
+                this.SoundStopped(sender, e);
             }
         }
         
         internal void RaiseOnSoundLoaded(object sender, _DAmp3djEvents_SoundLoadedEvent e)
         {
-            if ((this.OnSoundLoaded != null))
+            if ((this.SoundLoaded != null))
             {
-                this.OnSoundLoaded(sender, e);
+                this.SoundLoaded(sender, e);
             }
         }
         
         internal void RaiseOnPlayListDone(object sender, _DAmp3djEvents_PlayListDoneEvent e)
         {
-            if ((this.OnPlayListDone != null))
+            if ((this.PlayListDone != null))
             {
-                this.OnPlayListDone(sender, e);
+                this.PlayListDone(sender, e);
             }
         }
         
@@ -189,9 +191,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnDeviceChange(object sender, System.EventArgs e)
         {
-            if ((this.OnDeviceChange != null))
+            if ((this.DeviceChange != null))
             {
-                this.OnDeviceChange(sender, e);
+                this.DeviceChange(sender, e);
             }
         }
         
@@ -201,89 +203,89 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnVUMeterValueChange(object sender, _DAmp3djEvents_VUMeterValueChangeEvent e)
         {
-            if ((this.OnVUMeterValueChange != null))
+            if ((this.VUMeterValueChange != null))
             {
-                this.OnVUMeterValueChange(sender, e);
+                this.VUMeterValueChange(sender, e);
             }
         }
         
         internal void RaiseOnSoundClosed(object sender, _DAmp3djEvents_SoundClosedEvent e)
         {
-            if ((this.OnSoundClosed != null))
+            if ((this.SoundClosed != null))
             {
-                this.OnSoundClosed(sender, e);
+                this.SoundClosed(sender, e);
             }
         }
         
         internal void RaiseOnOutputDeviceChanged(object sender, _DAmp3djEvents_OutputDeviceChangedEvent e)
         {
-            if ((this.OnOutputDeviceChanged != null))
+            if ((this.OutputDeviceChanged != null))
             {
-                this.OnOutputDeviceChanged(sender, e);
+                this.OutputDeviceChanged(sender, e);
             }
         }
         
         internal void RaiseOnDurationChanged(object sender, _DAmp3djEvents_DurationChangedEvent e)
         {
-            if ((this.OnDurationChanged != null))
+            if ((this.DurationChanged != null))
             {
-                this.OnDurationChanged(sender, e);
+                this.DurationChanged(sender, e);
             }
         }
         
         internal void RaiseOnBPMAvailable(object sender, _DAmp3djEvents_BPMAvailableEvent e)
         {
-            if ((this.OnBPMAvailable != null))
+            if ((this.BPMAvailable != null))
             {
-                this.OnBPMAvailable(sender, e);
+                this.BPMAvailable(sender, e);
             }
         }
         
         internal void RaiseOnFadingVolumeChanged(object sender, _DAmp3djEvents_FadingVolumeChangedEvent e)
         {
-            if ((this.OnFadingVolumeChanged != null))
+            if ((this.FadingVolumeChanged != null))
             {
-                this.OnFadingVolumeChanged(sender, e);
+                this.FadingVolumeChanged(sender, e);
             }
         }
         
         internal void RaiseOnFadingPointReached(object sender, _DAmp3djEvents_FadingPointReachedEvent e)
         {
-            if ((this.OnFadingPointReached != null))
+            if ((this.FadingPointReached != null))
             {
-                this.OnFadingPointReached(sender, e);
+                this.FadingPointReached(sender, e);
             }
         }
         
         internal void RaiseOnFadeInStarted(object sender, _DAmp3djEvents_FadeInStartedEvent e)
         {
-            if ((this.OnFadeInStarted != null))
+            if ((this.FadeInStarted != null))
             {
-                this.OnFadeInStarted(sender, e);
+                this.FadeInStarted(sender, e);
             }
         }
         
         internal void RaiseOnFadeInCompleted(object sender, _DAmp3djEvents_FadeInCompletedEvent e)
         {
-            if ((this.OnFadeInCompleted != null))
+            if ((this.FadeInCompleted != null))
             {
-                this.OnFadeInCompleted(sender, e);
+                this.FadeInCompleted(sender, e);
             }
         }
         
         internal void RaiseOnFadeOutStarted(object sender, _DAmp3djEvents_FadeOutStartedEvent e)
         {
-            if ((this.OnFadeOutStarted != null))
+            if ((this.FadeOutStarted != null))
             {
-                this.OnFadeOutStarted(sender, e);
+                this.FadeOutStarted(sender, e);
             }
         }
         
         internal void RaiseOnFadeOutCompleted(object sender, _DAmp3djEvents_FadeOutCompletedEvent e)
         {
-            if ((this.OnFadeOutCompleted != null))
+            if ((this.FadeOutCompleted != null))
             {
-                this.OnFadeOutCompleted(sender, e);
+                this.FadeOutCompleted(sender, e);
             }
         }
         
@@ -292,9 +294,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnTriggerReached(object sender, _DAmp3djEvents_TriggerReachedEvent e)
         {
-            if ((this.OnTriggerReached != null))
+            if ((this.TriggerReached != null))
             {
-                this.OnTriggerReached(sender, e);
+                this.TriggerReached(sender, e);
             }
         }
         
@@ -303,17 +305,17 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnCdPlayerStatusChanged(object sender, _DAmp3djEvents_CdPlayerStatusChangedEvent e)
         {
-            if ((this.OnCdPlayerStatusChanged != null))
+            if ((this.CdPlayerStatusChanged != null))
             {
-                this.OnCdPlayerStatusChanged(sender, e);
+                this.CdPlayerStatusChanged(sender, e);
             }
         }
         
         internal void RaiseOnSoundSyncLoaded(object sender, _DAmp3djEvents_SoundSyncLoadedEvent e)
         {
-            if ((this.OnSoundSyncLoaded != null))
+            if ((this.SoundSyncLoaded != null))
             {
-                this.OnSoundSyncLoaded(sender, e);
+                this.SoundSyncLoaded(sender, e);
             }
         }
         
@@ -323,33 +325,33 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnCdReadTrackStart(object sender, _DAmp3djEvents_CdReadTrackStartEvent e)
         {
-            if ((this.OnCdReadTrackStart != null))
+            if ((this.CdReadTrackStart != null))
             {
-                this.OnCdReadTrackStart(sender, e);
+                this.CdReadTrackStart(sender, e);
             }
         }
         
         internal void RaiseOnCdReadTrackPercentage(object sender, _DAmp3djEvents_CdReadTrackPercentageEvent e)
         {
-            if ((this.OnCdReadTrackPercentage != null))
+            if ((this.CdReadTrackPercentage != null))
             {
-                this.OnCdReadTrackPercentage(sender, e);
+                this.CdReadTrackPercentage(sender, e);
             }
         }
         
         internal void RaiseOnCdReadTrackStop(object sender, _DAmp3djEvents_CdReadTrackStopEvent e)
         {
-            if ((this.OnCdReadTrackStop != null))
+            if ((this.CdReadTrackStop != null))
             {
-                this.OnCdReadTrackStop(sender, e);
+                this.CdReadTrackStop(sender, e);
             }
         }
         
         internal void RaiseOnSilencePositionAvailable(object sender, _DAmp3djEvents_SilencePositionAvailableEvent e)
         {
-            if ((this.OnSilencePositionAvailable != null))
+            if ((this.SilencePositionAvailable != null))
             {
-                this.OnSilencePositionAvailable(sender, e);
+                this.SilencePositionAvailable(sender, e);
             }
         }
         
@@ -358,9 +360,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnRangeLoopDone(object sender, _DAmp3djEvents_RangeLoopDoneEvent e)
         {
-            if ((this.OnRangeLoopDone != null))
+            if ((this.RangeLoopDone != null))
             {
-                this.OnRangeLoopDone(sender, e);
+                this.RangeLoopDone(sender, e);
             }
         }
         
@@ -369,25 +371,25 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnPCMTotalSizeRead(object sender, _DAmp3djEvents_PCMTotalSizeReadEvent e)
         {
-            if ((this.OnPCMTotalSizeRead != null))
+            if ((this.PCMTotalSizeRead != null))
             {
-                this.OnPCMTotalSizeRead(sender, e);
+                this.PCMTotalSizeRead(sender, e);
             }
         }
         
         internal void RaiseOnMetaTagChanged(object sender, _DAmp3djEvents_MetaTagChangedEvent e)
         {
-            if ((this.OnMetaTagChanged != null))
+            if ((this.MetaTagChanged != null))
             {
-                this.OnMetaTagChanged(sender, e);
+                this.MetaTagChanged(sender, e);
             }
         }
         
         internal void RaiseOnDownloadComplete(object sender, _DAmp3djEvents_DownloadCompleteEvent e)
         {
-            if ((this.OnDownloadComplete != null))
+            if ((this.DownloadComplete != null))
             {
-                this.OnDownloadComplete(sender, e);
+                this.DownloadComplete(sender, e);
             }
         }
         
@@ -396,9 +398,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnDownloadBuffering(object sender, _DAmp3djEvents_DownloadBufferingEvent e)
         {
-            if ((this.OnDownloadBuffering != null))
+            if ((this.DownloadBuffering != null))
             {
-                this.OnDownloadBuffering(sender, e);
+                this.DownloadBuffering(sender, e);
             }
         }
         
@@ -408,25 +410,25 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnStreamLoaded(object sender, _DAmp3djEvents_StreamLoadedEvent e)
         {
-            if ((this.OnStreamLoaded != null))
+            if ((this.StreamLoaded != null))
             {
-                this.OnStreamLoaded(sender, e);
+                this.StreamLoaded(sender, e);
             }
         }
         
         internal void RaiseOnPlayListStreamLoaded(object sender, _DAmp3djEvents_PlayListStreamLoadedEvent e)
         {
-            if ((this.OnPlayListStreamLoaded != null))
+            if ((this.PlayListStreamLoaded != null))
             {
-                this.OnPlayListStreamLoaded(sender, e);
+                this.PlayListStreamLoaded(sender, e);
             }
         }
         
         internal void RaiseOnServerClosed(object sender, _DAmp3djEvents_ServerClosedEvent e)
         {
-            if ((this.OnServerClosed != null))
+            if ((this.ServerClosed != null))
             {
-                this.OnServerClosed(sender, e);
+                this.ServerClosed(sender, e);
             }
         }
         
@@ -436,89 +438,89 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnWaveAnalysisStart(object sender, _DAmp3djEvents_WaveAnalysisStartEvent e)
         {
-            if ((this.OnWaveAnalysisStart != null))
+            if ((this.WaveAnalysisStart != null))
             {
-                this.OnWaveAnalysisStart(sender, e);
+                this.WaveAnalysisStart(sender, e);
             }
         }
         
         internal void RaiseOnWaveAnalysisPerc(object sender, _DAmp3djEvents_WaveAnalysisPercEvent e)
         {
-            if ((this.OnWaveAnalysisPerc != null))
+            if ((this.WaveAnalysisPerc != null))
             {
-                this.OnWaveAnalysisPerc(sender, e);
+                this.WaveAnalysisPerc(sender, e);
             }
         }
         
         internal void RaiseOnWaveAnalysisStop(object sender, _DAmp3djEvents_WaveAnalysisStopEvent e)
         {
-            if ((this.OnWaveAnalysisStop != null))
+            if ((this.WaveAnalysisStop != null))
             {
-                this.OnWaveAnalysisStop(sender, e);
+                this.WaveAnalysisStop(sender, e);
             }
         }
         
         internal void RaiseOnPlayListSoundLoadFailure(object sender, _DAmp3djEvents_PlayListSoundLoadFailureEvent e)
         {
-            if ((this.OnPlayListSoundLoadFailure != null))
+            if ((this.PlayListSoundLoadFailure != null))
             {
-                this.OnPlayListSoundLoadFailure(sender, e);
+                this.PlayListSoundLoadFailure(sender, e);
             }
         }
         
         internal void RaiseOnExportToWavStart(object sender, _DAmp3djEvents_ExportToWavStartEvent e)
         {
-            if ((this.OnExportToWavStart != null))
+            if ((this.ExportToWavStart != null))
             {
-                this.OnExportToWavStart(sender, e);
+                this.ExportToWavStart(sender, e);
             }
         }
         
         internal void RaiseOnExportToWavPerc(object sender, _DAmp3djEvents_ExportToWavPercEvent e)
         {
-            if ((this.OnExportToWavPerc != null))
+            if ((this.ExportToWavPerc != null))
             {
-                this.OnExportToWavPerc(sender, e);
+                this.ExportToWavPerc(sender, e);
             }
         }
         
         internal void RaiseOnExportToWavStop(object sender, _DAmp3djEvents_ExportToWavStopEvent e)
         {
-            if ((this.OnExportToWavStop != null))
+            if ((this.ExportToWavStop != null))
             {
-                this.OnExportToWavStop(sender, e);
+                this.ExportToWavStop(sender, e);
             }
         }
         
         internal void RaiseOnCddbServersListAvailable(object sender, _DAmp3djEvents_CddbServersListAvailableEvent e)
         {
-            if ((this.OnCddbServersListAvailable != null))
+            if ((this.CddbServersListAvailable != null))
             {
-                this.OnCddbServersListAvailable(sender, e);
+                this.CddbServersListAvailable(sender, e);
             }
         }
         
         internal void RaiseOnCddbAlbumInfoAvailable(object sender, _DAmp3djEvents_CddbAlbumInfoAvailableEvent e)
         {
-            if ((this.OnCddbAlbumInfoAvailable != null))
+            if ((this.CddbAlbumInfoAvailable != null))
             {
-                this.OnCddbAlbumInfoAvailable(sender, e);
+                this.CddbAlbumInfoAvailable(sender, e);
             }
         }
         
         internal void RaiseOnCdCoverURLsAvailable(object sender, _DAmp3djEvents_CdCoverURLsAvailableEvent e)
         {
-            if ((this.OnCdCoverURLsAvailable != null))
+            if ((this.CdCoverURLsAvailable != null))
             {
-                this.OnCdCoverURLsAvailable(sender, e);
+                this.CdCoverURLsAvailable(sender, e);
             }
         }
         
         internal void RaiseOnCdCoverPictureFileAvailable(object sender, _DAmp3djEvents_CdCoverPictureFileAvailableEvent e)
         {
-            if ((this.OnCdCoverPictureFileAvailable != null))
+            if ((this.CdCoverPictureFileAvailable != null))
             {
-                this.OnCdCoverPictureFileAvailable(sender, e);
+                this.CdCoverPictureFileAvailable(sender, e);
             }
         }
         
@@ -528,33 +530,33 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnSpectrumValueChange(object sender, _DAmp3djEvents_SpectrumValueChangeEvent e)
         {
-            if ((this.OnSpectrumValueChange != null))
+            if ((this.SpectrumValueChange != null))
             {
-                this.OnSpectrumValueChange(sender, e);
+                this.SpectrumValueChange(sender, e);
             }
         }
         
         internal void RaiseOnEqualizerLoaded(object sender, _DAmp3djEvents_EqualizerLoadedEvent e)
         {
-            if ((this.OnEqualizerLoaded != null))
+            if ((this.EqualizerLoaded != null))
             {
-                this.OnEqualizerLoaded(sender, e);
+                this.EqualizerLoaded(sender, e);
             }
         }
         
         internal void RaiseOnVstParamChanged(object sender, _DAmp3djEvents_VstParamChangedEvent e)
         {
-            if ((this.OnVstParamChanged != null))
+            if ((this.VstParamChanged != null))
             {
-                this.OnVstParamChanged(sender, e);
+                this.VstParamChanged(sender, e);
             }
         }
         
         internal void RaiseOnVstEditorResized(object sender, _DAmp3djEvents_VstEditorResizedEvent e)
         {
-            if ((this.OnVstEditorResized != null))
+            if ((this.VstEditorResized != null))
             {
-                this.OnVstEditorResized(sender, e);
+                this.VstEditorResized(sender, e);
             }
         }
         
@@ -564,9 +566,9 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnWarnNoOutputDevice(object sender, System.EventArgs e)
         {
-            if ((this.OnWarnNoOutputDevice != null))
+            if ((this.WarnNoOutputDevice != null))
             {
-                this.OnWarnNoOutputDevice(sender, e);
+                this.WarnNoOutputDevice(sender, e);
             }
         }
         
@@ -576,17 +578,17 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnBeatsAvailableOffline(object sender, _DAmp3djEvents_BeatsAvailableOfflineEvent e)
         {
-            if ((this.OnBeatsAvailableOffline != null))
+            if ((this.BeatsAvailableOffline != null))
             {
-                this.OnBeatsAvailableOffline(sender, e);
+                this.BeatsAvailableOffline(sender, e);
             }
         }
         
         internal void RaiseOnBeatDetectedRealTime(object sender, _DAmp3djEvents_BeatDetectedRealTimeEvent e)
         {
-            if ((this.OnBeatDetectedRealTime != null))
+            if ((this.BeatDetectedRealTime != null))
             {
-                this.OnBeatDetectedRealTime(sender, e);
+                this.BeatDetectedRealTime(sender, e);
             }
         }
         
@@ -596,33 +598,33 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnPlayListLoadStart(object sender, _DAmp3djEvents_PlayListLoadStartEvent e)
         {
-            if ((this.OnPlayListLoadStart != null))
+            if ((this.PlayListLoadStart != null))
             {
-                this.OnPlayListLoadStart(sender, e);
+                this.PlayListLoadStart(sender, e);
             }
         }
         
         internal void RaiseOnPlayListLoadPerc(object sender, _DAmp3djEvents_PlayListLoadPercEvent e)
         {
-            if ((this.OnPlayListLoadPerc != null))
+            if ((this.PlayListLoadPerc != null))
             {
-                this.OnPlayListLoadPerc(sender, e);
+                this.PlayListLoadPerc(sender, e);
             }
         }
         
         internal void RaiseOnPlayListLoadDone(object sender, _DAmp3djEvents_PlayListLoadDoneEvent e)
         {
-            if ((this.OnPlayListLoadDone != null))
+            if ((this.PlayListLoadDone != null))
             {
-                this.OnPlayListLoadDone(sender, e);
+                this.PlayListLoadDone(sender, e);
             }
         }
         
         internal void RaiseOnCuePointReached(object sender, _DAmp3djEvents_CuePointReachedEvent e)
         {
-            if ((this.OnCuePointReached != null))
+            if ((this.CuePointReached != null))
             {
-                this.OnCuePointReached(sender, e);
+                this.CuePointReached(sender, e);
             }
         }
         
@@ -632,49 +634,49 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnLrcFileAvailable(object sender, _DAmp3djEvents_LrcFileAvailableEvent e)
         {
-            if ((this.OnLrcFileAvailable != null))
+            if ((this.LrcFileAvailable != null))
             {
-                this.OnLrcFileAvailable(sender, e);
+                this.LrcFileAvailable(sender, e);
             }
         }
         
         internal void RaiseOnLrcAdvanceTimeLineFull(object sender, _DAmp3djEvents_LrcAdvanceTimeLineFullEvent e)
         {
-            if ((this.OnLrcAdvanceTimeLineFull != null))
+            if ((this.LrcAdvanceTimeLineFull != null))
             {
-                this.OnLrcAdvanceTimeLineFull(sender, e);
+                this.LrcAdvanceTimeLineFull(sender, e);
             }
         }
         
         internal void RaiseOnLrcRealTimeLineFull(object sender, _DAmp3djEvents_LrcRealTimeLineFullEvent e)
         {
-            if ((this.OnLrcRealTimeLineFull != null))
+            if ((this.LrcRealTimeLineFull != null))
             {
-                this.OnLrcRealTimeLineFull(sender, e);
+                this.LrcRealTimeLineFull(sender, e);
             }
         }
         
         internal void RaiseOnLrcRealTimeLinePortion(object sender, _DAmp3djEvents_LrcRealTimeLinePortionEvent e)
         {
-            if ((this.OnLrcRealTimeLinePortion != null))
+            if ((this.LrcRealTimeLinePortion != null))
             {
-                this.OnLrcRealTimeLinePortion(sender, e);
+                this.LrcRealTimeLinePortion(sender, e);
             }
         }
         
         internal void RaiseOnSoundDurationChanged(object sender, _DAmp3djEvents_SoundDurationChangedEvent e)
         {
-            if ((this.OnSoundDurationChanged != null))
+            if ((this.SoundDurationChanged != null))
             {
-                this.OnSoundDurationChanged(sender, e);
+                this.SoundDurationChanged(sender, e);
             }
         }
         
         internal void RaiseOnCuePointsLoaded(object sender, _DAmp3djEvents_CuePointsLoadedEvent e)
         {
-            if ((this.OnCuePointsLoaded != null))
+            if ((this.CuePointsLoaded != null))
             {
-                this.OnCuePointsLoaded(sender, e);
+                this.CuePointsLoaded(sender, e);
             }
         }
         
@@ -684,17 +686,17 @@ namespace AxAMP3DJLib
         /// </summary>
         internal void RaiseOnCastingPlayerStart(object sender, _DAmp3djEvents_CastingPlayerStartEvent e)
         {
-            if ((this.OnCastingPlayerStart != null))
+            if ((this.CastingPlayerStart != null))
             {
-                this.OnCastingPlayerStart(sender, e);
+                this.CastingPlayerStart(sender, e);
             }
         }
         
         internal void RaiseOnCastingPlayerPerc(object sender, _DAmp3djEvents_CastingPlayerPercEvent e)
         {
-            if ((this.OnCastingPlayerPerc != null))
+            if ((this.CastingPlayerPerc != null))
             {
-                this.OnCastingPlayerPerc(sender, e);
+                this.CastingPlayerPerc(sender, e);
             }
         }
     }

@@ -14,7 +14,7 @@ namespace AMP3DJLib
     [ClassInterfaceAttribute(ClassInterfaceType.None)]
     [TypeLibTypeAttribute(((short)(0x0026)))]
     [ComImportAttribute()]
-    public class Amp3djClass : _DAmp3dj, Amp3dj, _DAmp3djEvents_Event
+    public partial class Amp3djClass : _DAmp3dj, Amp3dj, _DAmp3djEvents_Event
     {
         
         /// <summary>

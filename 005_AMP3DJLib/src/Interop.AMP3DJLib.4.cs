@@ -11,7 +11,7 @@ namespace AMP3DJLib
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.InterfaceTypeAttribute(((System.Runtime.InteropServices.ComInterfaceType)(2)))]
     [System.Runtime.InteropServices.GuidAttribute("6F714D44-E4EF-11D4-93EF-00D0D7032099")]
-    public interface _DAmp3dj
+    public partial interface _DAmp3dj
     {
         /// <summary>
         /// Declarations in this interface are bound by DispId, not by position, because the

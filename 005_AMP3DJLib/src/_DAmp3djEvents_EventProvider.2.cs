@@ -3,6 +3,7 @@ using System.Runtime.InteropServices.ComTypes;
 using System.Diagnostics.CodeAnalysis;
 
 namespace AMP3DJLib {
+#if DUPLICATE
     /// <summary>
     /// Handler types are hidden from COM because only managed subscribers use them. Each delegate's
     /// parameter list must match the interface method of the same name in type and order, or the
@@ -11,19 +12,27 @@ namespace AMP3DJLib {
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_SoundDoneEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_SoundPlayingEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_SoundPausedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_SoundStoppedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     /// <summary>
     /// nItemIndex identifies the item that was loaded, so handlers can tell playlist entries apart
     /// on one player.
@@ -32,14 +41,18 @@ namespace AMP3DJLib {
     public delegate void _DAmp3djEvents_SoundLoadedEventHandler(
         short nPlayer, 
         short nItemIndex);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_PlayListDoneEventHandler(
         short nPlayer);
+#endif
 
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_DeviceChangeEventHandler();
 
+#if DUPLICATE
     /// <summary>
     /// Left and right peaks arrive as separate shorts in one call, so a handler sees both channels
     /// from the same moment.
@@ -49,16 +62,22 @@ namespace AMP3DJLib {
         short nPlayer, 
         short nPeakLeft, 
         short nPeakRight);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_SoundClosedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_OutputDeviceChangedEventHandler(
         short nPlayer, 
         short nOutput);
+#endif
 
+#if DUPLICATE
     /// <summary>
     /// Unlike most events here, the duration is an int rather than a short, so it holds values
     /// above 32767.
@@ -67,41 +86,56 @@ namespace AMP3DJLib {
     public delegate void _DAmp3djEvents_DurationChangedEventHandler(
         short nPlayer, 
         int nNewDuration);
+#endif
 
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_BPMAvailableEventHandler(
         short nPlayer, 
         float fBpm);
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_FadingVolumeChangedEventHandler(
         short nPlayer, 
         float fVolume);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_FadingPointReachedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_FadeInStartedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_FadeInCompletedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_FadeOutStartedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_FadeOutCompletedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_TriggerReachedEventHandler(
         short nPlayer, 
         short nTriggerID);
+#endif
 
     /// <summary>
     /// nDrive identifies a CD drive, not a player, so it must not be used as a player index.
@@ -111,6 +145,7 @@ namespace AMP3DJLib {
         short nDrive, 
         enumCdStates nCdStatus);
 
+#if DUPLICATE
     /// <summary>
     /// nResult reports success or failure of the load, so a handler must check it before using the
     /// sound.
@@ -119,6 +154,7 @@ namespace AMP3DJLib {
     public delegate void _DAmp3djEvents_SoundSyncLoadedEventHandler(
         short nPlayer, 
         enumErrorCodes nResult);
+#endif
 
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_CdReadTrackStartEventHandler(
@@ -140,6 +176,7 @@ namespace AMP3DJLib {
         short nDrive, 
         short nTrack);
 
+#if DUPLICATE
     /// <summary>
     /// Both silence positions arrive together as ints in one call.
     /// </summary>
@@ -148,24 +185,33 @@ namespace AMP3DJLib {
         short nPlayer, 
         int nInitialSilencePos, 
         int nFinalSilencePos);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_RangeLoopDoneEventHandler(
         short nPlayer, 
         int nRemainingLoops);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_PCMTotalSizeReadEventHandler(
         short nPlayer, 
         int nDataSize);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_MetaTagChangedEventHandler(
         short nPlayer);
+#endif
 
+#if DUPLICATE
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_DownloadCompleteEventHandler(
         short nPlayer);
+#endif
 
     [ComVisible(false)]
     public delegate void _DAmp3djEvents_DownloadBufferingEventHandler(
