@@ -3,6 +3,26 @@ Partial Public Class frmProgress
 
 #Region "Forms & Methods"
 
+    ''' <summary>
+    ''' Lists the sound editor's WMA profiles, standard and Pro, in the order SaveAsWMA reads them.
+    ''' </summary>
+    Private Sub frmProgress_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim nFrequency As Integer
+        Dim nChannels As Short
+        Dim nBitsPerSample As Short
+        Dim nInfo As Integer
+        Dim nEncodeMode As ACTIVESOUNDEDITORLib.enumWmaEncodeModes
+        Dim i As Short
+        lstWMAStandard.Items.Clear()
+        For i = 0 To ActiveSoundEditor1.EncodeFormats.WMA.GetEncodingProfileCount() - 1
+            lstWMAStandard.Items.Add(ActiveSoundEditor1.EncodeFormats.WMA.GetEncodingProfileInfo(i, nFrequency, nChannels, nInfo, nEncodeMode))
+        Next i
+        lstWMAPro.Items.Clear()
+        For i = 0 To ActiveSoundEditor1.EncodeFormats.WMA.GetEncodingProfileProCount() - 1
+            lstWMAPro.Items.Add(ActiveSoundEditor1.EncodeFormats.WMA.GetEncodingProfileProInfo(i, nFrequency, nChannels, nBitsPerSample, nInfo, nEncodeMode))
+        Next i
+    End Sub
+
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' Nothing is running yet, or anything that ran has finished, so there is nothing to
         ' cancel. Tag and CD reading leave the status empty, so Cancel does nothing during that

@@ -440,17 +440,17 @@ Partial Public Class frmProgress
 			End If
 		End If
 		' AAC wrapped in MP4 is what makes the output an M4A file.
-		ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.VBENCODING_AAC
+		ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_AAC
 		ActiveSoundEditor1.EncodeFormats.AAC.WrapInMP4 = True
 		If frmMain.rbM4ABitrate.Checked = True Then
-			ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = ACTIVESOUNDEDITORLib.enumAacEncodeModes.VBAAC_BITRATE
+			ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = ACTIVESOUNDEDITORLib.enumAacEncodeModes.AAC_ENCODE_CUSTOM
 			' -c carries the sample rate. Each tag value is wrapped in doubled quotes, which
 			' produce literal quote characters in the string.
 			ActiveSoundEditor1.EncodeFormats.AAC.CustomString = "-b " & Bitrate.ToString & " -c " & samplerate.ToString & " --artist """ & strAudioInfoArtist & """ --title """ & strAudioInfoTitle & """ --album """ & strAudioInfoAlbum & """ --genre """ & strAudioInfoGenre & """ --track """ & strAudioInfoTrack & """ --comment """ & strAudioInfoComment & """ --year """ & strAudioInfoYear & """"
 		Else
 			' Both branches set the same encode mode. Quality and bitrate differ only by the -q or
 			' -b switch in CustomString.
-			ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = ACTIVESOUNDEDITORLib.enumAacEncodeModes.VBAAC_BITRATE
+			ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = ACTIVESOUNDEDITORLib.enumAacEncodeModes.AAC_ENCODE_CUSTOM
 			ActiveSoundEditor1.EncodeFormats.AAC.CustomString = "-q " & Bitrate.ToString & " -c " & samplerate.ToString & " --artist """ & strAudioInfoArtist & """ --title """ & strAudioInfoTitle & """ --album """ & strAudioInfoAlbum & """ --genre """ & strAudioInfoGenre & """ --track """ & strAudioInfoTrack & """ --comment """ & strAudioInfoComment & """ --year """ & strAudioInfoYear & """"
 		End If
 		' The sample rate and channel count passed here repeat the values given to the encoder.

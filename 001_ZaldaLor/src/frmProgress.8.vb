@@ -610,4 +610,73 @@ Partial Public Class frmProgress
             ll_starttime, ll_endtime, str_filename)
     End Sub
 
+    ''' <summary>
+    ''' Exports the chosen range as WMA with the profile of the lstWMA entry. lstWMA lists the
+    ''' standard profiles of lstWMAStandard first, then the Pro profiles of lstWMAPro, so an index
+    ''' past the standard ones picks a Pro profile.
+    ''' </summary>
+    Private Sub SaveAsWMA()
+        Dim ll_starttime As Long
+        Dim ll_endtime As Long
+        Dim ll_samplerate As Integer
+        Dim ll_channels As Short
+        Dim ll_bits As Short
+        Dim ll_info As Integer
+        Dim nEncodeMode As ACTIVESOUNDEDITORLib.enumWmaEncodeModes
+        Dim nProfile As Short = frmMain.lstWMA.SelectedIndex
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = 3    ' WMA format
+        If nProfile < lstWMAStandard.Items.Count Then
+            ActiveSoundEditor1.EncodeFormats.WMA.GetEncodingProfileInfo(nProfile, ll_samplerate, ll_channels, ll_info, nEncodeMode)
+            ActiveSoundEditor1.EncodeFormats.WMA.EncodeMode = ACTIVESOUNDEDITORLib.enumWmaEncodeModes.WMA_ENCODE_PROFILE_STD
+        Else
+            nProfile = nProfile - lstWMAStandard.Items.Count
+            ActiveSoundEditor1.EncodeFormats.WMA.GetEncodingProfileProInfo(nProfile, ll_samplerate, ll_channels, ll_bits, ll_info, nEncodeMode)
+            ActiveSoundEditor1.EncodeFormats.WMA.EncodeMode = ACTIVESOUNDEDITORLib.enumWmaEncodeModes.WMA_ENCODE_PROFILE_PRO
+        End If
+        ActiveSoundEditor1.EncodeFormats.WMA.ProfileIndex = nProfile
+        Dim str_filename As String = getOutputFilename()
+        If frmMain.EdCutBegin.Value = 0 And frmMain.EdCutEnd.Value = 100 Then
+            ll_starttime = 0
+            ll_endtime = -1
+        End If
+        If frmMain.EdCutBegin.Value > 0 Then
+            ll_starttime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutBegin.Value / 100)
+        End If
+        If frmMain.EdCutEnd.Value < 100 Then
+            ll_endtime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutEnd.Value / 100)
+        End If
+        ActiveSoundEditor1.ExportToFile(ll_samplerate, ll_channels, 0, _
+            ll_starttime, ll_endtime, str_filename)
+    End Sub
+
+    ''' <summary>
+    ''' Exports the chosen range as FLAC with the sample size, rate and channels of the lstFLAC
+    ''' entry. lstFLAC runs through 8-, 16- and 24-bit, each over the nine rates from 48,000 Hz
+    ''' down to 8,000 Hz, stereo before mono.
+    ''' </summary>
+    Private Sub SaveAsFLAC()
+        Dim ll_starttime As Long
+        Dim ll_endtime As Long
+        Dim ll_samplerate() As Long = {48000, 44100, 32000, 24000, 22050, 16000, 12000, 11025, 8000}
+        Dim ll_channels As Long = 2
+        Dim nEntry As Integer = frmMain.lstFLAC.SelectedIndex
+        If nEntry Mod 2 = 1 Then ll_channels = 1
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = 19    ' FLAC format
+        ' 0 is 8-bit, 1 is 16-bit and 2 is 24-bit.
+        ActiveSoundEditor1.EncodeFormats.FLAC.EncodeMode = nEntry \ 18
+        Dim str_filename As String = getOutputFilename()
+        If frmMain.EdCutBegin.Value = 0 And frmMain.EdCutEnd.Value = 100 Then
+            ll_starttime = 0
+            ll_endtime = -1
+        End If
+        If frmMain.EdCutBegin.Value > 0 Then
+            ll_starttime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutBegin.Value / 100)
+        End If
+        If frmMain.EdCutEnd.Value < 100 Then
+            ll_endtime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutEnd.Value / 100)
+        End If
+        ActiveSoundEditor1.ExportToFile(ll_samplerate((nEntry Mod 18) \ 2), ll_channels, 0, _
+            ll_starttime, ll_endtime, str_filename)
+    End Sub
+
 End Class

@@ -15,7 +15,7 @@ namespace AxACTIVESOUNDEDITORLib
 	[DefaultEvent("SoundEditStarted")]
 	[AxHost.Clsid("{1ba4141c-f322-49aa-96fc-d2814fc7eeb2}")]
 	[DesignTimeVisible(true)]
-	public class AxActiveSoundEditor : AxHost
+	public partial class AxActiveSoundEditor : AxHost
 	{
 		/// <summary>
 		/// Null until AttachInterfaces has run and again whenever the cast to the typed interface

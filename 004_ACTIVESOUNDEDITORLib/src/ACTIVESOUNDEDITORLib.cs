@@ -9,7 +9,7 @@ namespace ACTIVESOUNDEDITORLib
     /// runs.
     /// </summary>
     [ComImport, Guid("55F7D51F-7969-491D-8FC8-CCF8233940FB"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable)]
-    public interface IEncodeAAC
+    public partial interface IEncodeAAC
     {
         /// <summary>
         /// Valid mode indexes run from 0 to this count minus one. The index is a short, so a count
@@ -48,7 +48,7 @@ namespace ACTIVESOUNDEDITORLib
     }
 
     [ComImport, Guid("83B8709C-1BD3-4AC2-8C48-E66FB41D9582"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    public interface IEncodeAIFF
+    public partial interface IEncodeAIFF
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(2)]
         short GetEncodeModesCount();
@@ -58,7 +58,7 @@ namespace ACTIVESOUNDEDITORLib
     }
 
     [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable), Guid("D3F0C38D-37BD-496E-8C35-5E4E7EFCADA9"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    public interface IEncodeAU
+    public partial interface IEncodeAU
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(2)]
         short GetEncodeModesCount();
@@ -78,7 +78,7 @@ namespace ACTIVESOUNDEDITORLib
     }
 
     [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("C1B68ECD-E005-40C0-BDC0-239DCDAAB854")]
-    public interface IEncodeFLAC
+    public partial interface IEncodeFLAC
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(2)]
         short GetEncodeModesCount();
@@ -98,7 +98,7 @@ namespace ACTIVESOUNDEDITORLib
     }
 
     [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable), Guid("0DEDB5B9-5E0F-4691-B194-C7772CBF542B"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    public interface IEncodeMP3
+    public partial interface IEncodeMP3
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(7)]
         short GetEncodeModesCount();
@@ -122,7 +122,7 @@ namespace ACTIVESOUNDEDITORLib
     }
 
     [ComImport, Guid("2299AD6C-4C5E-4E93-9882-CE52030F2D6D"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    public interface IEncodeOGG
+    public partial interface IEncodeOGG
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(7)]
         short GetEncodeModesCount();
@@ -192,7 +192,7 @@ namespace ACTIVESOUNDEDITORLib
     }
 
     [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("FC40AB77-ACE8-4B10-B5BC-1E41C565E692")]
-    public interface IEncodeWAV
+    public partial interface IEncodeWAV
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(2)]
         short GetEncodeModesCount();
@@ -202,7 +202,7 @@ namespace ACTIVESOUNDEDITORLib
     }
 
     [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable), Guid("769626B5-6C48-4543-B021-30B80F14348B"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    public interface IEncodeWMA
+    public partial interface IEncodeWMA
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(4)]
         short GetEncodeModesCount();

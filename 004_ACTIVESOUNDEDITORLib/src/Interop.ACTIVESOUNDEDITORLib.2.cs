@@ -462,7 +462,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("ABB4CE38-3C34-4725-81FE-4B3E4A5D477E")]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(2)))]
-    public class EncodeAACClass : IEncodeAAC, EncodeAAC {
+    public partial class EncodeAACClass : IEncodeAAC, EncodeAAC {
         
         /// <summary>
         /// Returns a 16-bit count. Mode indexes for GetEncodeModeDesc run from 0 to this value

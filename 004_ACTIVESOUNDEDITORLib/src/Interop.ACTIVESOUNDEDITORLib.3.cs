@@ -89,7 +89,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("D165B6D8-E965-4058-9EC5-B7B6B5BFBEEA")]
-    public class EncodeAIFFClass : IEncodeAIFF, EncodeAIFF {
+    public partial class EncodeAIFFClass : IEncodeAIFF, EncodeAIFF {
         /// <summary>
         /// The count is a short, matching the short index that GetEncodeModeDesc takes.
         /// </summary>
@@ -111,7 +111,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("7370FC6F-D1F4-41BA-8F10-28DAAC13AB1A")]
-    public class EncodeAUClass : IEncodeAU, EncodeAU {
+    public partial class EncodeAUClass : IEncodeAU, EncodeAU {
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
         [global::System.Runtime.InteropServices.DispIdAttribute(2)]
         public virtual extern short GetEncodeModesCount();
@@ -141,7 +141,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("BA94F4EB-A083-4B7D-A8C1-CCE507EA4913")]
-    public class EncodeFLACClass : IEncodeFLAC, EncodeFLAC {
+    public partial class EncodeFLACClass : IEncodeFLAC, EncodeFLAC {
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
         [global::System.Runtime.InteropServices.DispIdAttribute(2)]
         public virtual extern short GetEncodeModesCount();
@@ -175,7 +175,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("54626192-5DB3-4880-89D9-7F5FDFD9586F")]
-    public class EncodeMP3Class : IEncodeMP3, EncodeMP3 {
+    public partial class EncodeMP3Class : IEncodeMP3, EncodeMP3 {
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
         [global::System.Runtime.InteropServices.DispIdAttribute(7)]
         public virtual extern short GetEncodeModesCount();
@@ -225,7 +225,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("B8A3550F-AAFC-4F06-B8A1-45D370CD7FDD")]
-    public class EncodeOGGClass : IEncodeOGG, EncodeOGG {
+    public partial class EncodeOGGClass : IEncodeOGG, EncodeOGG {
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
         [global::System.Runtime.InteropServices.DispIdAttribute(7)]
         public virtual extern short GetEncodeModesCount();
@@ -330,7 +330,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("94DEB28D-0E29-49D0-9808-C93AD33CA6C9")]
-    public class EncodeWAVClass : IEncodeWAV, EncodeWAV {
+    public partial class EncodeWAVClass : IEncodeWAV, EncodeWAV {
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
         [global::System.Runtime.InteropServices.DispIdAttribute(2)]
         public virtual extern short GetEncodeModesCount();
@@ -349,7 +349,7 @@ namespace ACTIVESOUNDEDITORLib {
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     [global::System.Runtime.InteropServices.GuidAttribute("83CE4E6E-54FE-4D31-BB12-3047C7B9E4EC")]
-    public class EncodeWMAClass : IEncodeWMA, EncodeWMA {
+    public partial class EncodeWMAClass : IEncodeWMA, EncodeWMA {
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
         [global::System.Runtime.InteropServices.DispIdAttribute(4)]
         public virtual extern short GetEncodeModesCount();

@@ -10,7 +10,7 @@ namespace ACTIVESOUNDEDITORLib
     /// late binding to that member.
     /// </summary>
     [ComImport, Guid("BEA756F3-21D3-40E8-971E-95C47C4FE07F"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FNonExtensible)]
-    public interface _DActiveSoundEditor
+    public partial interface _DActiveSoundEditor
     {
         /// <summary>
         /// PreserveSig means failures come back as the returned enumErrorCodes value rather than as

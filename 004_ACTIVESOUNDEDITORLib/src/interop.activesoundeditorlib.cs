@@ -18,7 +18,7 @@ namespace ACTIVESOUNDEDITORLib
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("ACTIVESOUNDEDITORLib._DActiveSoundEditorEvents\0\0")]
     [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)]
-    public class ActiveSoundEditorClass : _DActiveSoundEditor, ActiveSoundEditor, _DActiveSoundEditorEvents_Event
+    public partial class ActiveSoundEditorClass : _DActiveSoundEditor, ActiveSoundEditor, _DActiveSoundEditorEvents_Event
     {
         /// <summary>
         /// PreserveSig means the native return value comes back as is instead of becoming an
