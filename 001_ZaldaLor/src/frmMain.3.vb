@@ -232,10 +232,11 @@ Partial Public Class frmMain
 	End Sub
 	
 	Private Sub HideForm(ByVal FormName As System.Windows.Forms.Form)
+		' Also removes the form's taskbar button, so it does not appear while hidden. It comes
+		' first: under Mono, changing it on a minimized form during Load never returns.
+		FormName.ShowInTaskbar = False
 		FormName.WindowState = System.Windows.Forms.FormWindowState.Minimized
 		FormName.Hide()
-		' Also removes the form's taskbar button, so it does not appear while hidden.
-		FormName.ShowInTaskbar = False
 	End Sub
 	
 	Private Sub RightClickEvents()

@@ -327,12 +327,12 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub cmdAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAbout.Click
         ' The About box is shown modally with this form as its owner.
         frmAbout.ShowDialog(Me)
     End Sub
 
-    Private Sub cmdHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHelp.Click
         Dim allh As String
         allh = strPath & "\help.chm"
         ' Process.Start opens the help file with its associated viewer and throws if the file is
@@ -340,17 +340,17 @@ Partial Public Class frmMain
         System.Diagnostics.Process.Start(allh)
     End Sub
 
-    Private Sub cmdBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuy.Click
         ' On .NET Framework, Process.Start goes through the shell, so the URL opens in the default
         ' browser.
         System.Diagnostics.Process.Start(strBuyURL)
     End Sub
 
-    Private Sub cmdGeneral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGeneral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGeneral.Click
         setGeneralSettings()
     End Sub
 
-    Private Sub cmdCDRipping_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCDRipping_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCDRipping.Click
         setCDASettings()
     End Sub
 
@@ -469,35 +469,35 @@ Partial Public Class frmMain
         pFLAC.Visible = True
     End Sub
 
-    Private Sub cmdMP3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdMP3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMP3.Click
         setMP3Settings()
     End Sub
 
-    Private Sub cmdM4A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdM4A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdM4A.Click
         setM4ASettings()
     End Sub
 
-    Private Sub cmdAAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdAAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAAC.Click
         setAACSettings()
     End Sub
 
-    Private Sub cmdWMA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdWMA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWMA.Click
         setWMASettings()
     End Sub
 
-    Private Sub cmdOGG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdOGG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOGG.Click
         setOGGSettings()
     End Sub
 
-    Private Sub cmdWAV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdWAV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWAV.Click
         setWAVSettings()
     End Sub
 
-    Private Sub cmdFLAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdFLAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFLAC.Click
         setFLACSettings()
     End Sub
 
-    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' The settings are written before the form closes.
         SaveZaldalorSettings()
         Me.Close()

@@ -88,13 +88,13 @@ Partial Public Class frmMain
 
   End Function
 
-  Private Sub cmdCancel_Click(sender As Object, e As EventArgs)
+  Private Sub cmdCancel_Click(sender As Object, e As EventArgs) Handles cmdCancel.Click
 
     Me.Close()
 
   End Sub
 
-  Private Sub rbOGGQuality_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub rbOGGQuality_CheckedChanged(sender As Object, e As EventArgs) Handles rbOGGQuality.CheckedChanged
 
     ' CheckedChanged also fires on the radio button being cleared. Only the newly checked button
     ' sets which control is enabled.
@@ -108,7 +108,7 @@ Partial Public Class frmMain
   End Sub
 
 
-  Private Sub rbOGGBitrate_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub rbOGGBitrate_CheckedChanged(sender As Object, e As EventArgs) Handles rbOGGBitrate.CheckedChanged
 
     If rbOGGBitrate.Checked = True Then
 
@@ -120,7 +120,7 @@ Partial Public Class frmMain
   End Sub
 
 
-  Private Sub rbAACBitrate_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub rbAACBitrate_CheckedChanged(sender As Object, e As EventArgs) Handles rbAACBitrate.CheckedChanged
 
     If rbAACBitrate.Checked = True Then
 
@@ -132,7 +132,7 @@ Partial Public Class frmMain
   End Sub
 
 
-  Private Sub rbAACQuality_CheckedChanged(sender As Object, e As EventArgs)
+  Private Sub rbAACQuality_CheckedChanged(sender As Object, e As EventArgs) Handles rbAACQuality.CheckedChanged
 
     If rbAACQuality.Checked = True Then
 

@@ -581,10 +581,10 @@ Partial Public Class frmMain
         setWAVPCM()
     End Sub
 
-    Private Sub cboOGGChannels_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboOGGChannels_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboOGGChannels.SelectedIndexChanged
         setOGGBitrate()
     End Sub
-    Private Sub cboOGGSampleRate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboOGGSampleRate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboOGGSampleRate.SelectedIndexChanged
         setOGGBitrate()
     End Sub
 
@@ -673,7 +673,7 @@ Partial Public Class frmMain
         End
     End Sub
 
-    Private Sub pGeneral_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pGeneral_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pGeneral.Paint
 
     End Sub
 
@@ -682,7 +682,7 @@ Partial Public Class frmMain
     ''' path. The text box then falls back to C:\Converted Audio and replaces any folder chosen
     ''' earlier.
     ''' </summary>
-    Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
         fbDirectory.SelectedPath = ""
         fbDirectory.ShowDialog()
         Dim saving_path As String = fbDirectory.SelectedPath
@@ -698,7 +698,7 @@ Partial Public Class frmMain
     ''' end snaps begin back to 0; with end at 40, dragging begin to 40 gives 0. The label then
     ''' shows the resulting value as a percentage.
     ''' </summary>
-    Private Sub EdCutBegin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EdCutBegin_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdCutBegin.Scroll
         If EdCutBegin.Value = EdCutEnd.Value Or EdCutBegin.Value > EdCutEnd.Value Then
             EdCutBegin.Value = 0
             lblBegin.Text = "0" & "%"
@@ -710,7 +710,7 @@ Partial Public Class frmMain
     ''' Mirror rule: end must stay strictly above begin, and reaching or passing it snaps end to
     ''' 100. With begin at 70, dragging end to 65 gives 100.
     ''' </summary>
-    Private Sub EdCutEnd_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EdCutEnd_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdCutEnd.Scroll
         If EdCutEnd.Value = EdCutBegin.Value Or EdCutEnd.Value < EdCutBegin.Value Then
             EdCutEnd.Value = 100
             lblEnd.Text = "100" & "%"
@@ -721,7 +721,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Keeps the public isOverwrite field equal to the checkbox state.
     ''' </summary>
-    Private Sub chkOverwrite_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkOverwrite_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOverwrite.CheckedChanged
         If Me.chkOverwrite.Checked = True Then
             isOverwrite = True
         Else
@@ -729,7 +729,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub lblWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblWebsite.Click
         Process.Start(strWebsite)
     End Sub
 

@@ -359,11 +359,12 @@ Partial Public Class frmProgress
             End While
         End If
 L0:
-        ' Errors are ignored from here on so the window always closes.
+        ' Errors are ignored from here on so the window is always put away. It is hidden, not
+        ' closed: ConvertToAudio reads this same form's status next, and shows it for the next file.
         On Error Resume Next
         strConversionStatus = "done"
         ProgressBar1.Value = 0
-        Close()
+        Hide()
     End Sub
 
     Private Sub ActiveSoundEditor1_SoundExportDone(ByVal sender As Object, ByVal e As AxACTIVESOUNDEDITORLib._DActiveSoundEditorEvents_SoundExportDoneEvent) Handles ActiveSoundEditor1.SoundExportDone
