@@ -11,7 +11,7 @@ namespace AxVBOLock
 {
     public class AxLockIt : Control, ISupportInitialize
     {
-        const int FreeUses = 30;
+        const int FreeUses = 9;
         const string UsesFile = "uses.dat";
         string path = "";
 

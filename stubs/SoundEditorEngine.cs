@@ -20,7 +20,7 @@ namespace Stubs
         readonly Control host;
         readonly _DActiveSoundEditorEvents sink;
         readonly Formats formats = new Formats();
-        string loaded;
+        string source, loaded;
         int duration;
         Process running;
         volatile bool cancelled;
@@ -51,11 +51,12 @@ namespace Stubs
         /// <summary>Decodes the file into a work copy; SoundLoadingPerc and SoundLoadingDone follow.</summary>
         public int LoadSound(string strPathname)
         {
-            string source = LocalPath(strPathname);
-            if (!File.Exists(source)) return (int)enumErrorCodes.ERR_INVALID_FILE;
+            string path = LocalPath(strPathname);
+            if (!File.Exists(path)) return (int)enumErrorCodes.ERR_INVALID_FILE;
             CloseSound();
+            source = path;
             string work = Path.Combine(Path.GetTempPath(), "soundeditor-" + Guid.NewGuid().ToString("N") + ".wav");
-            int total = (int)(Probe(source) * 1000);
+            int total = (int)(ParseSeconds(Probe(source, "format=duration")) * 1000);
             cancelled = false;
             Start(() =>
             {
@@ -64,7 +65,7 @@ namespace Stubs
                 if (ok)
                 {
                     loaded = work;
-                    duration = (int)(Probe(work) * 1000);
+                    duration = (int)(ParseSeconds(Probe(work, "format=duration")) * 1000);
                 }
                 else File.Delete(work);
                 Post(() => sink.SoundLoadingDone(ok ? enumBoolean.BOOL_TRUE : enumBoolean.BOOL_FALSE));
@@ -98,8 +99,12 @@ namespace Stubs
                 if (formats.FormatToUse == (int)enumEncodingFormats.ENCODING_FORMAT_MP3)
                 {
                     string pcm = Path.Combine(Path.GetTempPath(), "soundeditor-" + Guid.NewGuid().ToString("N") + ".wav");
+                    // An empty title is left to the encoder, which takes the source's own.
+                    List<string> lame = Switches(formats.MP3.CustomString);
+                    int title = lame.IndexOf("--tt") + 1;
+                    if (title > 0 && title < lame.Count && lame[title] == "") lame[title] = Probe(source, "format_tags=title");
                     ok = Run("ffmpeg", input.Concat(new[] { "-acodec", "pcm_s16le", pcm }), total, p => perc(p / 2))
-                        && Run("lame", Switches(formats.MP3.CustomString).Concat(new[] { pcm, target }), 0, null);
+                        && Run("lame", lame.Concat(new[] { pcm, target }), 0, null);
                     File.Delete(pcm);
                 }
                 else ok = Run("ffmpeg", input.Concat(formats.Encoder()).Concat(new[] { target }), total, perc);
@@ -138,13 +143,18 @@ namespace Stubs
             return (ms / 1000.0).ToString("0.000", CultureInfo.InvariantCulture);
         }
 
-        /// <summary>The length of a sound file in seconds, from ffprobe; 0 where it can't be read.</summary>
-        static double Probe(string file)
+        /// <summary>One entry of a sound file, such as format=duration, from ffprobe; "" where there is none.</summary>
+        static string Probe(string file, string entry)
         {
             var output = new StringBuilder();
-            Run("ffprobe", new[] { "-v", "error", "-show_entries", "format=duration", "-of", "default=nw=1:nk=1", file }, 0, null, output);
+            Run("ffprobe", new[] { "-v", "error", "-show_entries", entry, "-of", "default=nw=1:nk=1", file }, 0, null, output);
+            return output.ToString().Trim();
+        }
+
+        static double ParseSeconds(string text)
+        {
             double seconds;
-            return double.TryParse(output.ToString().Trim(), NumberStyles.Float, CultureInfo.InvariantCulture, out seconds) ? seconds : 0;
+            return double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, out seconds) ? seconds : 0;
         }
 
         bool Run(string tool, IEnumerable<string> args, int totalMs, Action<int> progress)
