@@ -119,12 +119,12 @@ Public Class Program
         Return Nothing
     End Function
 
-    ''' <summary>ffprobe's view of a sound file: the first stream's and the format's entries, tags as tag:name.</summary>
+    ''' <summary>ffprobe's view of a sound file: the first stream's entries, then the format's, tags as tag:name.</summary>
     Public Shared Function Probe(ByVal file As String) As Dictionary(Of String, String)
         Dim json As String = Tool("ffprobe", "-v error -print_format json -show_format -show_streams """ & file & """")
         Dim root As XElement = XElement.Load(JsonReaderWriterFactory.CreateJsonReader(Encoding.UTF8.GetBytes(json), New Xml.XmlDictionaryReaderQuotas()))
         Dim entries As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-        For Each part As XElement In {root.Element("format"), root.Element("streams").Elements().First()}
+        For Each part As XElement In {root.Element("streams").Elements().First(), root.Element("format")}
             For Each entry As XElement In part.Elements()
                 If entry.Name = "tags" Then
                     For Each tag As XElement In entry.Elements()
