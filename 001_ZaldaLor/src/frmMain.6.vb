@@ -45,17 +45,15 @@ Partial Public Class frmMain
                     cboM4ABitrate.SelectedIndex = 0
                 Else
                     ' For example, sample-rate index 0 or 1 with a channel index other than 0
-                    ' gives 10 entries, and "320 kbps" is selected.
+                    ' gives 8 entries, and "320 kbps" is selected.
                     cboM4ABitrate.Items.Add("320 kbps")
                     cboM4ABitrate.Items.Add("256 kbps")
                     cboM4ABitrate.Items.Add("224 kbps")
                     cboM4ABitrate.Items.Add("192 kbps")
                     cboM4ABitrate.Items.Add("160 kbps")
                     cboM4ABitrate.Items.Add("128 kbps")
+                    cboM4ABitrate.Items.Add("112 kbps")
                     cboM4ABitrate.Items.Add("96 kbps")
-                    cboM4ABitrate.Items.Add("64 kbps")
-                    cboM4ABitrate.Items.Add("32 kbps")
-                    cboM4ABitrate.Items.Add("16 kbps")
                     cboM4ABitrate.SelectedIndex = 0
                 End If
             Case 2
@@ -205,10 +203,8 @@ Partial Public Class frmMain
                     cboAACBitrate.Items.Add("192 kbps")
                     cboAACBitrate.Items.Add("160 kbps")
                     cboAACBitrate.Items.Add("128 kbps")
+                    cboAACBitrate.Items.Add("112 kbps")
                     cboAACBitrate.Items.Add("96 kbps")
-                    cboAACBitrate.Items.Add("64 kbps")
-                    cboAACBitrate.Items.Add("32 kbps")
-                    cboAACBitrate.Items.Add("16 kbps")
                     cboAACBitrate.SelectedIndex = 0
                 End If
             Case 2
