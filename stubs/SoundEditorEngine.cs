@@ -242,7 +242,8 @@ namespace Stubs
                 {
                     case enumEncodingFormats.ENCODING_FORMAT_WAV:
                         string[] wav = { "pcm_u8", "pcm_s16le", "pcm_s24le", "pcm_s32le", "pcm_f32le", "pcm_mulaw", "pcm_alaw", "adpcm_ima_wav", "adpcm_ms", "libgsm_ms" };
-                        return new[] { "-acodec", wav[WAV.EncodeMode], "-f", "wav" };
+                        // ffmpeg's GSM encoder takes 8,000 Hz alone, so GSM is encoded at that rate.
+                        return new[] { "-acodec", wav[WAV.EncodeMode], "-f", "wav" }.Concat(WAV.EncodeMode == 9 ? new[] { "-ar", "8000" } : new string[0]);
                     case enumEncodingFormats.ENCODING_FORMAT_AIFF:
                         string[] aiff = { "pcm_u8", "pcm_s8", "pcm_s16be", "pcm_s24be", "pcm_s32be", "pcm_f32be", "pcm_mulaw", "pcm_alaw", "gsm" };
                         return new[] { "-acodec", aiff[AIFF.EncodeMode], "-f", "aiff" };
@@ -265,7 +266,7 @@ namespace Stubs
                             aac = aac.Concat(new[] { "-q:a", (AAC.Quality / 100.0).ToString(CultureInfo.InvariantCulture) });
                         return aac.Concat(AAC.WrapInMP4 ? new[] { "-f", "ipod" } : new[] { "-f", "adts" });
                     case enumEncodingFormats.ENCODING_FORMAT_WMA:
-                        return new[] { "-acodec", "wmav2", "-b:a", WMA.Bitrate() + "k", "-f", "asf" };
+                        return new[] { "-acodec", "wmav2", "-b:a", WMA.Bitrate() + "k", "-ar", WMA.Frequency().ToString(), "-f", "asf" };
                     case enumEncodingFormats.ENCODING_FORMAT_FLAC:
                         return new[] { "-acodec", "flac", "-sample_fmt", FLAC.EncodeMode < 2 ? "s16" : "s32", "-f", "flac" };
                     default:
@@ -315,7 +316,8 @@ namespace Stubs
         /// <summary>
         /// The WMA settings and the encoder's profiles: frequency, channels, then a VBR quality
         /// (Q) or CBR kbps each; the Pro profiles are 24-bit CBR. ffmpeg's WMA encoder has no
-        /// quality mode, so a quality profile is encoded at twice its quality in kbps.
+        /// quality mode, so a quality profile is encoded at twice its quality in kbps; it takes
+        /// no less than 24 kbps and no more than 48,000 Hz, so profiles beyond are encoded at those.
         /// </summary>
         internal class WmaSettings : Settings
         {
@@ -372,12 +374,24 @@ namespace Stubs
                 return string.Format(CultureInfo.InvariantCulture, "WMA Pro; 24 bits; {0:#,0} Hz; Stereo; 24 bits; CBR; {1} kbps", nFrequency, nInfo);
             }
 
-            /// <summary>The kbps of the profile that EncodeMode and ProfileIndex name.</summary>
-            public int Bitrate()
+            /// <summary>The frequency, channels and info of the profile that EncodeMode and ProfileIndex name.</summary>
+            string[] Selected()
             {
                 bool pro = EncodeMode == (int)enumWmaEncodeModes.WMA_ENCODE_PROFILE_PRO;
-                string info = Profile(pro ? Pro : Standard, ProfileIndex)[2];
-                return info.StartsWith("Q") ? 2 * int.Parse(info.Substring(1)) : int.Parse(info);
+                return Profile(pro ? Pro : Standard, ProfileIndex);
+            }
+
+            /// <summary>The kbps of the selected profile.</summary>
+            public int Bitrate()
+            {
+                string info = Selected()[2];
+                return Math.Max(24, info.StartsWith("Q") ? 2 * int.Parse(info.Substring(1)) : int.Parse(info));
+            }
+
+            /// <summary>The frequency of the selected profile.</summary>
+            public int Frequency()
+            {
+                return Math.Min(48000, int.Parse(Selected()[0]));
             }
         }
     }

@@ -36,9 +36,9 @@ Partial Public Class frmProgress
 
                 lSampleRate = 48000
 
-                ' lDuration is taken from these tables only in CBR mode. The VBR block further
-                ' down sets it from cboMP3VBRQuality instead.
-                If frmMain.rbMP3CBR.Checked = True Then
+                ' The tables are read in both modes: CBR takes lDuration, VBR takes lStartByte and
+                ' lEndByte, and the VBR block further down sets lDuration from cboMP3VBRQuality.
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     ' Index 0 of cboMP3Channels is mono, and every other index takes the stereo
                     ' lists. The same combo also decides lChannels and strChannelMode below, so
@@ -164,7 +164,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 44100
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
@@ -284,7 +284,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 32000
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
@@ -421,7 +421,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 24000
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
@@ -529,7 +529,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 22050
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
@@ -648,7 +648,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 16000
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
@@ -784,7 +784,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 12000
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
@@ -920,7 +920,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 11025
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
@@ -1056,7 +1056,7 @@ Partial Public Class frmProgress
 
                 lSampleRate = 8000
 
-                If frmMain.rbMP3CBR.Checked = True Then
+                If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     If frmMain.cboMP3Channels.SelectedIndex = 0 Then 'mono
 
