@@ -85,7 +85,7 @@ namespace Stubs
         {
             if (loaded == null) return (int)enumErrorCodes.ERR_SOUND_NOT_LOADED;
             string target = LocalPath(strPathname);
-            var input = new List<string> { "-i", loaded, "-ss", Seconds(nStartPosition) };
+            var input = new List<string> { "-i", loaded, "-map_metadata", "-1", "-ss", Seconds(nStartPosition) };
             if (nEndPosition >= 0) input.AddRange(new[] { "-to", Seconds(nEndPosition) });
             if (nFrequency > 0) input.AddRange(new[] { "-ar", nFrequency.ToString() });
             if (nChannels > 0) input.AddRange(new[] { "-ac", nChannels.ToString() });

@@ -232,10 +232,9 @@ Partial Public Class frmMain
 	End Sub
 	
 	Private Sub HideForm(ByVal FormName As System.Windows.Forms.Form)
-		' Also removes the form's taskbar button, so it does not appear while hidden. It comes
-		' first: under Mono, changing it on a minimized form during Load never returns.
-		FormName.ShowInTaskbar = False
 		FormName.WindowState = System.Windows.Forms.FormWindowState.Minimized
+		' A hidden form has no taskbar button. ShowInTaskbar is not set: changing it gives the form
+		' a new window, and under Mono a new window raises Load, and with it the conversion, again.
 		FormName.Hide()
 	End Sub
 	

@@ -101,12 +101,12 @@ Public Class Program
         End If
         Using p As Process = Process.Start(info)
             Dim errors = p.StandardError.ReadToEndAsync()
-            Dim text As String = p.StandardOutput.ReadToEndAsync().Result
+            Dim text = p.StandardOutput.ReadToEndAsync()
             If Not p.WaitForExit(120000) Then
                 p.Kill()
-                Assert.Fail("the program did not end: " & text)
+                Assert.Fail("the program did not end")
             End If
-            Return text & errors.Result
+            Return text.Result & errors.Result
         End Using
     End Function
 
