@@ -14,6 +14,7 @@ namespace AxVBOLock
         const int FreeUses = 9;
         const string UsesFile = "uses.dat";
         string path = "";
+        bool unrecorded;
 
         public AxHost.State OcxState { get; set; }
         public bool Hidden { get; set; }
@@ -26,14 +27,24 @@ namespace AxVBOLock
             path = folder;
         }
 
-        /// <summary>Each check uses up one free conversion; the count stops at zero.</summary>
+        /// <summary>
+        /// Each check uses up one free conversion; the count stops at zero. A use that can't be
+        /// recorded leaves none.
+        /// </summary>
         public int GetTrialStatus()
         {
             int left = NumUses;
             if (left > 0)
             {
-                Directory.CreateDirectory(path);
-                File.WriteAllText(Path.Combine(path, UsesFile), (left - 1).ToString());
+                try
+                {
+                    Directory.CreateDirectory(path);
+                    File.WriteAllText(Path.Combine(path, UsesFile), (left - 1).ToString());
+                }
+                catch (Exception)
+                {
+                    unrecorded = true;
+                }
             }
             return 0;
         }
@@ -53,6 +64,7 @@ namespace AxVBOLock
         {
             get
             {
+                if (unrecorded) return 0;
                 string file = Path.Combine(path, UsesFile);
                 int left;
                 if (!File.Exists(file)) return FreeUses;
