@@ -47,15 +47,14 @@ Module mdPublic
             i = lines.Count - 1
         End If
         i += 1
-        Do While i < lines.Count AndAlso Not lines(i).StartsWith("[")
-            If lines(i).StartsWith(strKey & "=") Then
-                lines(i) = strKey & "=" & strValue
-                System.IO.File.WriteAllLines(IniFile(), lines)
-                Exit Sub
-            End If
+        Do While i < lines.Count AndAlso Not lines(i).StartsWith("[") AndAlso Not lines(i).StartsWith(strKey & "=")
             i += 1
         Loop
-        lines.Insert(i, strKey & "=" & strValue)
+        If i < lines.Count AndAlso lines(i).StartsWith(strKey & "=") Then
+            lines(i) = strKey & "=" & strValue
+        Else
+            lines.Insert(i, strKey & "=" & strValue)
+        End If
         System.IO.File.WriteAllLines(IniFile(), lines)
     End Sub
 
