@@ -1,7 +1,8 @@
 // Stand-in for the licence control's ActiveX wrapper, which this project does not have.
 // It is a licence check that never passes: every copy is "Not Registered", it has no key and
 // no registration number, and it counts the free conversions down in its own file in the
-// folder given by SetPath. Nothing in it raises the count.
+// folder given by SetPath. After a check, NumUses counts the conversion being checked
+// (1: the last free one, 0: none). Nothing in it raises the count.
 using System;
 using System.ComponentModel;
 using System.IO;
@@ -15,6 +16,7 @@ namespace AxVBOLock
         const string UsesFile = "uses.dat";
         string path = "";
         bool unrecorded;
+        int? atCheck;
 
         public AxHost.State OcxState { get; set; }
         public bool Hidden { get; set; }
@@ -33,7 +35,9 @@ namespace AxVBOLock
         /// </summary>
         public int GetTrialStatus()
         {
+            atCheck = null;
             int left = NumUses;
+            atCheck = left;
             if (left > 0)
             {
                 try
@@ -59,12 +63,13 @@ namespace AxVBOLock
             return "";
         }
 
-        /// <summary>The free conversions left: the number in the file (never above the full count; none if unreadable), or the full count where no file is kept yet.</summary>
+        /// <summary>The free conversions left, the one being checked included: the number in the file before the last check (never above the full count; none if unreadable), or the full count where no file is kept yet.</summary>
         public int NumUses
         {
             get
             {
                 if (unrecorded) return 0;
+                if (atCheck.HasValue) return atCheck.Value;
                 string file = Path.Combine(path, UsesFile);
                 int left;
                 if (!File.Exists(file)) return FreeUses;

@@ -9,8 +9,8 @@ Imports NUnit.Framework
 Public Class TagTests
     ''' <summary>
     ''' Converts a tagged MP3 source to MP3 (ID 100) and M4A (ID 1) and a tagged OGG source to OGG
-    ''' (ID 10), each with its tag box set as given, and returns the outputs' probes by name. The tags
-    ''' of m.* end in "M", those of o.ogg in "O".
+    ''' (ID 10) and MP3, each with its tag box set as given, and returns the outputs' probes by name. The tags
+    ''' of m.* end in "M", those of o.* in "O".
     ''' </summary>
     Private Shared Function ConvertTagged(ByVal tagged As Boolean) As Dictionary(Of String, Dictionary(Of String, String))
         Dim program As New Program()
@@ -22,7 +22,8 @@ Public Class TagTests
         program.Run("100," & program.List(mp3))
         program.Run("1," & program.List(mp3))
         program.Run("10," & program.List(ogg))
-        Return {"m.mp3", "m.m4a", "o.ogg"}.ToDictionary(Function(name) name, Function(name) Program.Probe(Path.Combine(program.Output, name)))
+        program.Run("100," & program.List(ogg))
+        Return {"m.mp3", "m.m4a", "o.ogg", "o.mp3"}.ToDictionary(Function(name) name, Function(name) Program.Probe(Path.Combine(program.Output, name)))
     End Function
 
     Private Shared Function Tag(ByVal probe As Dictionary(Of String, String), ByVal name As String) As String
@@ -31,7 +32,7 @@ Public Class TagTests
         Return value
     End Function
 
-    ''' <summary>With the tag boxes checked, the MP3, M4A and OGG outputs carry their source's title, artist and album.</summary>
+    ''' <summary>With the tag boxes checked, the MP3, M4A and OGG outputs (and an OGG source's MP3) carry their source's title, artist and album.</summary>
     <Test>
     Public Sub CheckedTagBoxCarriesTheSourceTags()
         For Each output In ConvertTagged(True)
