@@ -35,8 +35,7 @@ namespace AxVBOLock
         /// </summary>
         public int GetTrialStatus()
         {
-            atCheck = null;
-            int left = NumUses;
+            int left = unrecorded ? 0 : Kept;
             atCheck = left;
             if (left > 0)
             {
@@ -63,13 +62,21 @@ namespace AxVBOLock
             return "";
         }
 
-        /// <summary>The free conversions left, the one being checked included: the number in the file before the last check (never above the full count; none if unreadable), or the full count where no file is kept yet.</summary>
+        /// <summary>The free conversions left, the one being checked included: what the file kept before the last check, or before any check what it keeps now.</summary>
         public int NumUses
         {
             get
             {
                 if (unrecorded) return 0;
-                if (atCheck.HasValue) return atCheck.Value;
+                return atCheck ?? Kept;
+            }
+        }
+
+        /// <summary>The number in the file (never above the full count; none if unreadable), or the full count where no file is kept yet.</summary>
+        int Kept
+        {
+            get
+            {
                 string file = Path.Combine(path, UsesFile);
                 int left;
                 if (!File.Exists(file)) return FreeUses;

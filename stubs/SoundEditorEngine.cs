@@ -103,8 +103,11 @@ namespace Stubs
                     // container's, else the first stream's (Ogg keeps its tags there).
                     List<string> lame = Switches(formats.MP3.CustomString);
                     int title = lame.IndexOf("--tt") + 1;
-                    if (title > 0 && title < lame.Count && lame[title] == "") lame[title] = Probe(source, "format_tags=title");
-                    if (title > 0 && title < lame.Count && lame[title] == "") lame[title] = Probe(source, "stream_tags=title").Split('\n')[0].Trim();
+                    if (title > 0 && title < lame.Count && lame[title] == "")
+                    {
+                        lame[title] = Probe(source, "format_tags=title");
+                        if (lame[title] == "") lame[title] = Probe(source, "stream_tags=title").Split('\n')[0].Trim();
+                    }
                     ok = Run("ffmpeg", input.Concat(new[] { "-acodec", "pcm_s16le", pcm }), total, p => perc(p / 2))
                         && Run("lame", lame.Concat(new[] { pcm, target }), 0, null);
                     File.Delete(pcm);
