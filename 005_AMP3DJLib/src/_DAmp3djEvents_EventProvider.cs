@@ -25,13 +25,14 @@ namespace AMP3DJLib
         /// <summary>
         /// Holds one sink helper per successful add call, across all events together rather than
         /// per event. It is null in exactly the states where m_ConnectionPoint is null, because
-        /// Init creates both and the last remove clears both.
+        /// Init creates both and the last remove or Dispose clears both.
         /// </summary>
         private System.Collections.ArrayList m_aEventSinkHelpers;
 
         /// <summary>
-        /// Null before the first add and again after the last remove releases it. Add methods test
-        /// this field to decide whether to call Init; remove methods test the list instead.
+        /// Null before the first add and again after the last remove or Dispose releases it. Add
+        /// methods test this field to decide whether to call Init; remove methods test the list
+        /// instead.
         /// </summary>
         private IConnectionPoint m_ConnectionPoint;
 
@@ -5508,11 +5509,31 @@ namespace AMP3DJLib
         }
 
         /// <summary>
-        /// Only suppresses finalization of this instance. The connection point and advised sinks
-        /// are released solely through the remove methods.
+        /// Unadvises every listed sink, releases the connection point and suppresses finalization
+        /// of this instance.
         /// </summary>
         public void Dispose()
         {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    int len = m_aEventSinkHelpers.Count;
+                    for (int i = 0; (i < len); i = (i + 1))
+                    {
+                        _DAmp3djEvents_SinkHelper _sinkHelper = ((_DAmp3djEvents_SinkHelper)(m_aEventSinkHelpers[i]));
+                        m_ConnectionPoint.Unadvise(_sinkHelper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
             System.GC.SuppressFinalize(this);
         }
     }
