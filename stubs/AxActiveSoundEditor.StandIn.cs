@@ -1,7 +1,7 @@
 // Stand-in for the ActiveX container's part on this platform (Mono has no COM): where no control
 // can be created, the wrapper's ocx is the sound editor engine stand-in and the wrapper's own
 // event multicaster is the engine's sink, in place of COM activation and the connection point.
-// Compiled into the wrapper's project (002).
+// Compiled into the wrapper's project (AxACTIVESOUNDEDITORLib).
 using Stubs;
 
 namespace AxACTIVESOUNDEDITORLib

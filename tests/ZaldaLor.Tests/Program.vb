@@ -23,7 +23,7 @@ Public Class Program
         Directory.CreateDirectory(Bin)
         Directory.CreateDirectory(Machine)
         Directory.CreateDirectory(Home)
-        For Each source As String In {Path.Combine(Repository, "001_ZaldaLor", "src", "bin", "Debug", "net48"), Path.Combine(Repository, "tests", "Driver", "bin", "Debug", "net48")}
+        For Each source As String In {Path.Combine(Repository, "ZaldaLor", "src", "bin", "Debug", "net48"), Path.Combine(Repository, "tests", "Driver", "bin", "Debug", "net48")}
             For Each file As String In Directory.GetFiles(source)
                 IO.File.Copy(file, Path.Combine(Bin, Path.GetFileName(file)), True)
             Next
