@@ -195,7 +195,7 @@ Partial Public Class frmProgress
         iTrackIndex = 0
         m_bCddbInfoAvailable = False
         Amp3dj1.InitDJSystem(1, Handle, 0, 0, 0, 0)
-        Amp3dj1.EnableCdMonitor(1)
+        Amp3dj1.EnableCdMonitor(AMP3DJLib.enumBoolean.BOOL_TRUE)
         Dim nErr As AMP3DJLib.enumErrorCodes
         Dim icount As Integer
         Dim nDrives As Integer = Amp3dj1.GetCdDrivesCount
@@ -208,7 +208,7 @@ Partial Public Class frmProgress
                 indriveindex = icount
             End If
         Next icount
-        Amp3dj1.EnableCdMonitor(1)
+        Amp3dj1.EnableCdMonitor(AMP3DJLib.enumBoolean.BOOL_TRUE)
         ' The track number comes from the file name after its first five characters, with one
         ' leading zero dropped. For example, Track03 yields 3. A shorter or non-numeric name
         ' raises an error that ConvertNOW's handler catches.
@@ -397,7 +397,7 @@ L0:
     Private Sub ActiveSoundEditor1_SoundLoadingDone(ByVal sender As Object, ByVal e As AxACTIVESOUNDEDITORLib._DActiveSoundEditorEvents_SoundLoadingDoneEvent) Handles ActiveSoundEditor1.SoundLoadingDone
         ' A zero result means the file could not be loaded. On success the bar is pinned at 100
         ' and the export follows from here.
-        If e.bResult = 0 Then
+        If e.bResult = ACTIVESOUNDEDITORLib.enumBoolean.BOOL_FALSE Then
             If frmMain.flgCancel = False Then
                 MsgBox("File not supported!")
             End If

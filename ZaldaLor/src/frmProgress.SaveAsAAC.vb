@@ -410,15 +410,15 @@ Partial Public Class frmProgress
 
         ' The format and AAC options are all set on the control before ExportToFile is called at
         ' the end.
-        ActiveSoundEditor1.EncodeFormats.FormatToUse = 6
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_AAC
         If frmMain.rbAACBitrate.Checked = True Then
-            ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = 1 'Bitrate Mode
+            ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = ACTIVESOUNDEDITORLib.enumAacEncodeModes.AAC_ENCODE_CUSTOM 'Bitrate Mode
             ' The switch string is built from the looked-up values. For example, 44100 Hz at 128
             ' gives "-b 128 -c 44100". Bitrate and rate go only through this string in this mode,
             ' though rate is also passed to ExportToFile.
             ActiveSoundEditor1.EncodeFormats.AAC.CustomString = "-b " & bitrate.ToString & " -c " & rate.ToString
         Else
-            ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = 0 'Set quality mode
+            ActiveSoundEditor1.EncodeFormats.AAC.EncodeMode = ACTIVESOUNDEDITORLib.enumAacEncodeModes.AAC_ENCODE_VBR_QUALITY 'Set quality mode
             ' This is the trackbar value set above, not a bitrate from the tables.
             ActiveSoundEditor1.EncodeFormats.AAC.Quality = bitrate
         End If

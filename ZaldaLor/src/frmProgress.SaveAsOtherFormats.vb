@@ -363,7 +363,7 @@ Partial Public Class frmProgress
             ' the input values must do so.
             ll_endtime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutEnd.Value / 100)
         End If
-        ActiveSoundEditor1.EncodeFormats.FormatToUse = 4  ' OggVorbis format
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_OGG  ' OggVorbis format
         ' Turning tagging off clears the public fields themselves. Values the caller set are gone
         ' after this save, and every tag option is written with an empty value.
         If frmMain.chkOGGTag.Checked = False Then
@@ -436,8 +436,8 @@ Partial Public Class frmProgress
             ll_endtime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutEnd.Value / 100)
         End If
 
-        ActiveSoundEditor1.EncodeFormats.FormatToUse = 9    ' AU audio format
-        ActiveSoundEditor1.EncodeFormats.AU.EncodeMode = 1
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_AU    ' AU audio format
+        ActiveSoundEditor1.EncodeFormats.AU.EncodeMode = ACTIVESOUNDEDITORLib.enumAUEncodeModes.AU_ENCODE_PCM_S16
         ActiveSoundEditor1.ExportToFile(ll_samplerate, ll_channels, 0, _
             ll_starttime, ll_endtime, str_filename)
     End Sub
@@ -451,7 +451,7 @@ Partial Public Class frmProgress
         Dim ll_endtime As Long
         Dim ll_channels As Long
         Dim ll_samplerate As Long
-        ActiveSoundEditor1.EncodeFormats.FormatToUse = 1 ' Microsoft WAV format
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_WAV ' Microsoft WAV format
         ' The codec index sets the WAV EncodeMode and also decides how the cboWAVSampleRate index
         ' maps to Hz. An unmatched codec index leaves EncodeMode unset here and ll_samplerate at
         ' 0.
@@ -604,8 +604,8 @@ Partial Public Class frmProgress
         If frmMain.EdCutEnd.Value < 100 Then
             ll_endtime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutEnd.Value / 100)
         End If
-        ActiveSoundEditor1.EncodeFormats.FormatToUse = 8    ' AIFF audio format
-        ActiveSoundEditor1.EncodeFormats.AIFF.EncodeMode = 2
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_AIFF    ' AIFF audio format
+        ActiveSoundEditor1.EncodeFormats.AIFF.EncodeMode = ACTIVESOUNDEDITORLib.enumAIFFEncodeModes.AIFF_ENCODE_PCM_S16
         ActiveSoundEditor1.ExportToFile(ll_samplerate, ll_channels, 0, _
             ll_starttime, ll_endtime, str_filename)
     End Sub
@@ -624,7 +624,7 @@ Partial Public Class frmProgress
         Dim ll_info As Integer
         Dim nEncodeMode As ACTIVESOUNDEDITORLib.enumWmaEncodeModes
         Dim nProfile As Short = frmMain.lstWMA.SelectedIndex
-        ActiveSoundEditor1.EncodeFormats.FormatToUse = 3    ' WMA format
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_WMA    ' WMA format
         If nProfile < lstWMAStandard.Items.Count Then
             ActiveSoundEditor1.EncodeFormats.WMA.GetEncodingProfileInfo(nProfile, ll_samplerate, ll_channels, ll_info, nEncodeMode)
             ActiveSoundEditor1.EncodeFormats.WMA.EncodeMode = ACTIVESOUNDEDITORLib.enumWmaEncodeModes.WMA_ENCODE_PROFILE_STD
@@ -661,7 +661,7 @@ Partial Public Class frmProgress
         Dim ll_channels As Long = 2
         Dim nEntry As Integer = frmMain.lstFLAC.SelectedIndex
         If nEntry Mod 2 = 1 Then ll_channels = 1
-        ActiveSoundEditor1.EncodeFormats.FormatToUse = 19    ' FLAC format
+        ActiveSoundEditor1.EncodeFormats.FormatToUse = ACTIVESOUNDEDITORLib.enumEncodingFormats.ENCODING_FORMAT_FLAC    ' FLAC format
         ' 0 is 8-bit, 1 is 16-bit and 2 is 24-bit.
         ActiveSoundEditor1.EncodeFormats.FLAC.EncodeMode = nEntry \ 18
         Dim str_filename As String = getOutputFilename()
