@@ -89,8 +89,6 @@ L0:
     End Function
     Private Sub InputFileInfo()
         On Error GoTo L0
-        Dim strAudiFile As String
-        strAudiFile = txtFile.Text
         ' Pending UI messages are processed before the progress window is reset and shown.
         System.Windows.Forms.Application.DoEvents()
         frmProgress.ProgressBar1.Value = 0
@@ -131,38 +129,37 @@ L0:
     End Function
     Private Function GetConvertedFileName(ByVal strFileName As String) As String
 
-        Dim strFilename1, strFilename2, strDirectory As String
+        Dim strConvertedName, strDirectory As String
 
-        strFilename1 = strFileName
         strDirectory = txtDirectory.Text
-        If Mid(strFilename1, Len(strFilename1) - 4, 4) = ".CDA" Then
+        If Mid(strFileName, Len(strFileName) - 4, 4) = ".CDA" Then
         ElseIf Len(strDirectory) < 4 Then
-            strFilename2 = strDirectory & FilePart(strFilename1, "NameOnly")
+            strConvertedName = strDirectory & FilePart(strFileName, "NameOnly")
         Else
-            strFilename2 = strDirectory & "\" & FilePart(strFilename1, "NameOnly")
+            strConvertedName = strDirectory & "\" & FilePart(strFileName, "NameOnly")
         End If
         ' Any other command ID returns the name with no extension added.
         Select Case lblCmdID.Text
             Case "Option 100"
-                strFilename2 = strFilename2 & ".mp3"
+                strConvertedName = strConvertedName & ".mp3"
             Case "Option 1"
-                strFilename2 = strFilename2 & ".m4a"
+                strConvertedName = strConvertedName & ".m4a"
             Case "Option 2"
-                strFilename2 = strFilename2 & ".aac"
+                strConvertedName = strConvertedName & ".aac"
             Case "Option 11"
-                strFilename2 = strFilename2 & ".wma"
+                strConvertedName = strConvertedName & ".wma"
             Case "Option 10"
-                strFilename2 = strFilename2 & ".ogg"
+                strConvertedName = strConvertedName & ".ogg"
             Case "Option 12"
-                strFilename2 = strFilename2 & ".wav"
+                strConvertedName = strConvertedName & ".wav"
             Case "Option 3"
-                strFilename2 = strFilename2 & ".flac"
+                strConvertedName = strConvertedName & ".flac"
             Case "Option 5"
-                strFilename2 = strFilename2 & ".au"
+                strConvertedName = strConvertedName & ".au"
             Case "Option 4"
-                strFilename2 = strFilename2 & ".aiff"
+                strConvertedName = strConvertedName & ".aiff"
         End Select
 
-        GetConvertedFileName = strFilename2
+        GetConvertedFileName = strConvertedName
     End Function
 End Class

@@ -333,11 +333,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHelp.Click
-        Dim allh As String
-        allh = strPath & "\help.chm"
         ' Process.Start opens the help file with its associated viewer and throws if the file is
         ' not in the startup folder.
-        System.Diagnostics.Process.Start(allh)
+        System.Diagnostics.Process.Start(strPath & "\help.chm")
     End Sub
 
     Private Sub cmdBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuy.Click

@@ -611,9 +611,6 @@ Partial Public Class frmMain
     ''' notification sound, then start Timer1, whose tick closes the form and ends the program.
     ''' </summary>
     Public Sub CheckLastAudioEvents()
-        ' Nothing on a value type gives its zero value, so both of these reach PlaySound as zero.
-        Dim WhichWindow As IntPtr = Nothing 'handle of the window to which to send the message
-        Dim WindowMessage As UInteger = Nothing 'the message to send
         If flgCancel = True Then
 
         Else
@@ -629,7 +626,7 @@ Partial Public Class frmMain
             End If
             If chkSound.Checked = True Then
                 ' The sound file is notify.wav directly inside strPath.
-                PlaySound(strPath & "\notify.wav", WhichWindow, WindowMessage)
+                PlaySound(strPath & "\notify.wav", 0, SND_SYNC)
             End If
             ' Closing waits for Timer1's tick instead of happening here, so this method returns to
             ' its caller before the form closes.

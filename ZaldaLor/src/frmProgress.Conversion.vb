@@ -305,10 +305,9 @@ Partial Public Class frmProgress
         frmMain.isConversionProgress = True
         Dim iFilename As String = frmMain.txtFile.Text
         ProgressBar1.Value = 0
-        Dim oExtension As String
         ' Also fills lblSettings. An unmatched lblCmdID returns Nothing and leaves the label
         ' empty.
-        oExtension = getOutputExtension() ' set attributes too
+        getOutputExtension() ' set attributes too
 
         If LCase(frmMain.FilePart(iFilename, "ExtOnly")) = "cda" Then
             If frmMain.chkCDACDDB.Checked = True Then

@@ -1240,10 +1240,8 @@ Partial Public Class frmProgress
             End Select
         End If
 
-        Dim strInputFileName As String
         Dim strOutputFileName As String
 
-        strInputFileName = frmMain.txtFile.Text
         strOutputFileName = getOutputFilename()
 
         ' The untouched 0-100 range sends 0 and -1 as the cut points, with -1 as the end value for
