@@ -41,13 +41,13 @@ Partial Public Class frmMain
 							' target exists is marked done without converting.
 							If strOverwriteRespond <> "Skip All" Then
 								frmOverwrite.strOldFilename = GetConvertedFileName((lbItems.Items.Item(i)))
-								frmOverwrite.formload = True
+								frmOverwrite.isOpen = True
 								frmOverwrite.Show()
 								
 								' Shows the overwrite prompt without blocking and pumps messages
-								' until it clears formload. Its answer is then read from
+								' until it clears isOpen. Its answer is then read from
 								' strOverwriteRespond.
-								Do Until frmOverwrite.formload = False
+								Do Until frmOverwrite.isOpen = False
 									System.Windows.Forms.Application.DoEvents()
 								Loop 
 							Else
@@ -231,11 +231,11 @@ Partial Public Class frmMain
 		End If
 	End Sub
 	
-	Private Sub HideForm(ByVal FormName As System.Windows.Forms.Form)
-		FormName.WindowState = System.Windows.Forms.FormWindowState.Minimized
+	Private Sub HideForm(ByVal frm As System.Windows.Forms.Form)
+		frm.WindowState = System.Windows.Forms.FormWindowState.Minimized
 		' A hidden form has no taskbar button. ShowInTaskbar is not set: changing it gives the form
 		' a new window, and under Mono a new window raises Load, and with it the conversion, again.
-		FormName.Hide()
+		frm.Hide()
 	End Sub
 	
 	Private Sub RightClickEvents()
@@ -267,15 +267,15 @@ Partial Public Class frmMain
 		' Errors do not stop this routine. Execution goes on at the next statement.
 		On Error Resume Next
 		
-		Dim sFileName As String
+		Dim strCommandLine As String
 		Dim FSO As Object
 		
-		sFileName = Command()
-		lblCommandLine.Text = sFileName
-		If Len(sFileName) > 0 Then
+		strCommandLine = Command()
+		lblCommandLine.Text = strCommandLine
+		If Len(strCommandLine) > 0 Then
 			Dim lLocation As Long
-			Dim sPostWin As String
-			Dim st As String
+			Dim strOptionId As String
+			Dim strListFile As String
 			Const DIVISION_SYMBOL As String = ","
 			Dim LineOfFile As String
 			
@@ -283,18 +283,18 @@ Partial Public Class frmMain
 			
 			' The command line is "<option id>,<list file>". For example, "100,C:\t\list.txt" sets
 			' lblCmdID to "Option 100" and reads paths from C:\t\list.txt.
-			lLocation = InStr(1, sFileName, DIVISION_SYMBOL, CompareMethod.Text)
+			lLocation = InStr(1, strCommandLine, DIVISION_SYMBOL, CompareMethod.Text)
 			' Requires at least one character before the comma. A line with no comma, or one
 			' starting with a comma, loads nothing.
 			If lLocation > 1 Then
-				sPostWin = Mid(sFileName, 1, lLocation - 1)
-				lblCmdID.Text = "Option " & sPostWin
+				strOptionId = Mid(strCommandLine, 1, lLocation - 1)
+				lblCmdID.Text = "Option " & strOptionId
 				' A comma as the last character leaves no list file path, so nothing is read.
-				If lLocation < Len(sFileName) Then
-					st = Mid(sFileName, lLocation + 1, Len(sFileName))
+				If lLocation < Len(strCommandLine) Then
+					strListFile = Mid(strCommandLine, lLocation + 1, Len(strCommandLine))
 					
 					' The list file is read as UTF-16 (Encoding.Unicode), one path per line.
-					Dim textStreamReader As System.IO.TextReader = New System.IO.StreamReader(st, System.Text.Encoding.Unicode)
+					Dim textStreamReader As System.IO.TextReader = New System.IO.StreamReader(strListFile, System.Text.Encoding.Unicode)
 					
 					Do
 						LineOfFile = textStreamReader.ReadLine
@@ -311,7 +311,7 @@ Partial Public Class frmMain
 					textStreamReader.Close()
 					textStreamReader = Nothing
 					' Deletes the list file once its paths are read.
-					Kill(st)
+					Kill(strListFile)
 					
 				End If
 			End If

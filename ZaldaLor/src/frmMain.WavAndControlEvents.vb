@@ -560,7 +560,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Codec 4 is absent because its channel list is disabled and fixed at mono.
     ''' </summary>
-    Private Sub cboWAVChannels_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboWAVChannels.SelectedIndexChanged
+    Private Sub cboWAVChannels_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboWAVChannels.SelectedIndexChanged
         Select Case cboWAVCodec.SelectedIndex
             Case 0
                 setWAVPCM()

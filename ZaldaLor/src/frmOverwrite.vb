@@ -4,7 +4,7 @@ Public Class frmOverwrite
     ''' frmMain.
     ''' </summary>
     Public strOverwriteRespond, strFilter, strNewFileName, strOldFilename As String
-    Public formload As Boolean
+    Public isOpen As Boolean
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -18,12 +18,12 @@ Public Class frmOverwrite
     End Sub
 
     Private Sub frmOverwrite_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' formload is true only while the dialog is open.
-        formload = False
+        ' isOpen is true only while the dialog is open.
+        isOpen = False
     End Sub
 
     Private Sub frmOverwrite_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        formload = True
+        isOpen = True
         ' strOldFilename must be set before the form is shown, since Load reads it.
         lblMsg.Text = "File: " + strOldFilename + " already exists !" + vbNewLine + "Do you like to overwrite this file?"
     End Sub

@@ -303,29 +303,29 @@ Partial Public Class frmProgress
         On Error GoTo L0
 
         frmMain.isConversionProgress = True
-        Dim iFilename As String = frmMain.txtFile.Text
+        Dim strInputFile As String = frmMain.txtFile.Text
         ProgressBar1.Value = 0
         ' Also fills lblSettings. An unmatched lblCmdID returns Nothing and leaves the label
         ' empty.
         getOutputExtension() ' set attributes too
 
-        If LCase(frmMain.FilePart(iFilename, "ExtOnly")) = "cda" Then
+        If LCase(frmMain.FilePart(strInputFile, "ExtOnly")) = "cda" Then
             If frmMain.chkCDACDDB.Checked = True Then
-                ReadAudioCDInfo(iFilename)
+                ReadAudioCDInfo(strInputFile)
             End If
         Else
             Select Case frmMain.lblCmdID.Text
                 Case "Option 100"
                     If frmMain.chkMP3Tag.Checked = True Then
-                        ReadAudioInfo(iFilename)
+                        ReadAudioInfo(strInputFile)
                     End If
                 Case "Option 1"
                     If frmMain.chkM4ATag.Checked = True Then
-                        ReadAudioInfo(iFilename)
+                        ReadAudioInfo(strInputFile)
                     End If
                 Case "Option 10" ' ogg
                     If frmMain.chkOGGTag.Checked = True Then
-                        ReadAudioInfo(iFilename)
+                        ReadAudioInfo(strInputFile)
                     End If
             End Select
         End If
@@ -342,12 +342,12 @@ Partial Public Class frmProgress
         ActiveSoundEditor1.CloseSound()
         ActiveSoundEditor1.SetLoadingMode(0)
         Dim nErr As ACTIVESOUNDEDITORLib.enumErrorCodes
-        nErr = ActiveSoundEditor1.LoadSound(iFilename)
+        nErr = ActiveSoundEditor1.LoadSound(strInputFile)
         ' A nonzero code means loading never started, so no completion event will arrive and the
         ' wait below is skipped.
         If nErr Then
             If frmMain.flgCancel = False Then
-                MsgBox("Cannot load file " & iFilename & " due to error!")
+                MsgBox("Cannot load file " & strInputFile & " due to error!")
             End If
         Else
             ' Waits until SoundLoadingDone or SoundExportDone sets done. Application.DoEvents

@@ -142,13 +142,13 @@ Partial Public Class frmProgress
     ''' <summary>
     ''' Drops only the double quote, backslash and colon. All other characters are kept.
     ''' </summary>
-    Private Function ReplaceOpenQouteString(ByVal strTempID3String As String) As String
+    Private Function ReplaceQuoteString(ByVal strTempID3String As String) As String
 
         'MODULE ID: INFO
 
         'Removes quote, backslash and colon characters
         If strTempID3String = "" Then
-            ReplaceOpenQouteString = ""
+            ReplaceQuoteString = ""
             Exit Function
         Else
             Dim strTempString As String
@@ -158,7 +158,7 @@ Partial Public Class frmProgress
             strTempString = strTempString.Replace("\", "")
             strTempString = strTempString.Replace(":", "")
 
-            ReplaceOpenQouteString = strTempString
+            ReplaceQuoteString = strTempString
         End If
     End Function
 

@@ -13,9 +13,9 @@ Partial Public Class frmProgress
 	''' tag choices read from frmMain, then exports it to the file from getOutputFilename.
 	''' </summary>
 	Private Sub SaveAsM4A()
-		Dim Start As Long
+		Dim lCutBegin As Long
 		Dim Bitrate As Long
-		Dim Endl As Long
+		Dim lCutEnd As Long
 		Dim Channels As Long
 		Dim samplerate As Long
 		Dim OutputFilename As String
@@ -393,19 +393,19 @@ Partial Public Class frmProgress
 			Bitrate = frmMain.tbM4AQuality.Value
 		End If
 		OutputFilename = getOutputFilename()
-		' The untouched 0 to 100 range exports the whole sound with Start 0 and Endl -1.
+		' The untouched 0 to 100 range exports the whole sound with lCutBegin 0 and lCutEnd -1.
 		If frmMain.EdCutBegin.Value = 0 And frmMain.EdCutEnd.Value = 100 Then
-			Start = 0
-			Endl = -1
+			lCutBegin = 0
+			lCutEnd = -1
 		End If
 		If frmMain.EdCutBegin.Value > 0 Then
 			' The percentage is scaled by the sound duration, in the same units. For example, a
 			' duration of 200000 with begin 25 gives 50000. Option Strict Off rounds the Double
 			' result into the Long.
-			Start = ActiveSoundEditor1.GetSoundDuration() * (frmMain.EdCutBegin.Value / 100)
+			lCutBegin = ActiveSoundEditor1.GetSoundDuration() * (frmMain.EdCutBegin.Value / 100)
 		End If
 		If frmMain.EdCutEnd.Value < 100 Then
-			Endl = ActiveSoundEditor1.GetSoundDuration() * (frmMain.EdCutEnd.Value / 100)
+			lCutEnd = ActiveSoundEditor1.GetSoundDuration() * (frmMain.EdCutEnd.Value / 100)
 		End If
 		' The tag fields are public and filled by the caller before this runs. Clearing them still
 		' emits each switch, with an empty quoted value.
@@ -419,11 +419,11 @@ Partial Public Class frmProgress
 			strAudioInfoComment = ""
 		Else
 			' These values sit between double quotes in the encoder option string, so they pass
-			' through ReplaceOpenQouteString first. Genre, track and year do not.
-			strAudioInfoAlbum = ReplaceOpenQouteString(strAudioInfoAlbum)
-			strAudioInfoArtist = ReplaceOpenQouteString(strAudioInfoArtist)
-			strAudioInfoTitle = ReplaceOpenQouteString(strAudioInfoTitle)
-			strAudioInfoComment = ReplaceOpenQouteString(strAudioInfoComment)
+			' through ReplaceQuoteString first. Genre, track and year do not.
+			strAudioInfoAlbum = ReplaceQuoteString(strAudioInfoAlbum)
+			strAudioInfoArtist = ReplaceQuoteString(strAudioInfoArtist)
+			strAudioInfoTitle = ReplaceQuoteString(strAudioInfoTitle)
+			strAudioInfoComment = ReplaceQuoteString(strAudioInfoComment)
 			' Truncation runs after quote replacement, so the limit applies to the replaced text.
 			' Mid is 1-based, so Mid(s, 1, 34) keeps the first 34 characters.
 			If strAudioInfoArtist.Length > 34 Then
@@ -454,8 +454,8 @@ Partial Public Class frmProgress
 			ActiveSoundEditor1.EncodeFormats.AAC.CustomString = "-q " & Bitrate.ToString & " -c " & samplerate.ToString & " --artist """ & strAudioInfoArtist & """ --title """ & strAudioInfoTitle & """ --album """ & strAudioInfoAlbum & """ --genre """ & strAudioInfoGenre & """ --track """ & strAudioInfoTrack & """ --comment """ & strAudioInfoComment & """ --year """ & strAudioInfoYear & """"
 		End If
 		' The sample rate and channel count passed here repeat the values given to the encoder.
-		' Start and Endl are in the same units as GetSoundDuration.
-		ActiveSoundEditor1.ExportToFile(samplerate, Channels, 0, Start, Endl, OutputFilename)
+		' lCutBegin and lCutEnd are in the same units as GetSoundDuration.
+		ActiveSoundEditor1.ExportToFile(samplerate, Channels, 0, lCutBegin, lCutEnd, OutputFilename)
 	End Sub
 #End Region
 End Class

@@ -11,15 +11,15 @@ Partial Public Class frmProgress
     ''' </summary>
     Private Sub SaveAsMP3()
 
-        ' lDuration carries the value after -b in CBR mode (kbps) and the value after -V in VBR
-        ' mode (0-9). lStartByte and lEndByte carry the kbps values written after -b and -B in the
-        ' VBR switches. All three start at 0, and 0 is what reaches the switch string when no Case
-        ' matches.
+        ' lBitrateOrQuality carries the value after -b in CBR mode (kbps) and the value after -V in
+        ' VBR mode (0-9). lVBRMinBitrate and lVBRMaxBitrate carry the kbps values written after -b
+        ' and -B in the VBR switches. All three start at 0, and 0 is what reaches the switch string
+        ' when no Case matches.
         Dim lCutBegin As Long
         Dim lCutEnd As Long
-        Dim lDuration As Long
-        Dim lStartByte As Long
-        Dim lEndByte As Long
+        Dim lBitrateOrQuality As Long
+        Dim lVBRMinBitrate As Long
+        Dim lVBRMaxBitrate As Long
         Dim lChannels As Long
         Dim strChannelMode As String
         Dim lSampleRate As Long
@@ -36,8 +36,8 @@ Partial Public Class frmProgress
 
                 lSampleRate = 48000
 
-                ' The tables are read in both modes: CBR takes lDuration, VBR takes lStartByte and
-                ' lEndByte, and the VBR block further down sets lDuration from cboMP3VBRQuality.
+                ' The tables are read in both modes: CBR takes lBitrateOrQuality, VBR takes lVBRMinBitrate and
+                ' lVBRMaxBitrate, and the VBR block further down sets lBitrateOrQuality from cboMP3VBRQuality.
                 If frmMain.rbMP3CBR.Checked = True Or frmMain.rbMP3VBR.Checked = True Then
 
                     ' Index 0 of cboMP3Channels is mono, and every other index takes the stereo
@@ -49,52 +49,52 @@ Partial Public Class frmProgress
                         ' the stereo branch. Index 5 gives 64 kbps.
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                         End Select
 
-                        ' Uses the same index-to-kbps order as the CBR list above. lStartByte
+                        ' Uses the same index-to-kbps order as the CBR list above. lVBRMinBitrate
                         ' becomes the number after -b in the VBR switches.
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                         End Select
 
-                        ' lEndByte becomes the number after -B in the VBR switches. Nothing here
-                        ' checks that it is at least lStartByte, so a maximum picked below the
+                        ' lVBRMaxBitrate becomes the number after -B in the VBR switches. Nothing here
+                        ' checks that it is at least lVBRMinBitrate, so a maximum picked below the
                         ' minimum reaches the encoder as given.
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                         End Select
 
                     Else 'stereo 
@@ -104,53 +104,53 @@ Partial Public Class frmProgress
                         ' 8.
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 320
+                                lBitrateOrQuality = 320
                             Case 1
-                                lDuration = 256
+                                lBitrateOrQuality = 256
                             Case 2
-                                lDuration = 224
+                                lBitrateOrQuality = 224
                             Case 3
-                                lDuration = 192
+                                lBitrateOrQuality = 192
                             Case 4
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 5
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 6
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '320
-                                lStartByte = 320
+                                lVBRMinBitrate = 320
                             Case 1 '256
-                                lStartByte = 256
+                                lVBRMinBitrate = 256
                             Case 2 '224
-                                lStartByte = 224
+                                lVBRMinBitrate = 224
                             Case 3 '192
-                                lStartByte = 192
+                                lVBRMinBitrate = 192
                             Case 4 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 5 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 6 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '320
-                                lEndByte = 320
+                                lVBRMaxBitrate = 320
                             Case 1 '256
-                                lEndByte = 256
+                                lVBRMaxBitrate = 256
                             Case 2 '224
-                                lEndByte = 224
+                                lVBRMaxBitrate = 224
                             Case 3 '192
-                                lEndByte = 192
+                                lVBRMaxBitrate = 192
                             Case 4 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 5 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 6 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                         End Select
 
 
@@ -170,106 +170,106 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                         End Select
 
                     Else 'stereo
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 320
+                                lBitrateOrQuality = 320
                             Case 1
-                                lDuration = 256
+                                lBitrateOrQuality = 256
                             Case 2
-                                lDuration = 224
+                                lBitrateOrQuality = 224
                             Case 3
-                                lDuration = 192
+                                lBitrateOrQuality = 192
                             Case 4
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 5
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 6
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 7
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '320
-                                lStartByte = 320
+                                lVBRMinBitrate = 320
                             Case 1 '256
-                                lStartByte = 256
+                                lVBRMinBitrate = 256
                             Case 2 '224
-                                lStartByte = 224
+                                lVBRMinBitrate = 224
                             Case 3 '192
-                                lStartByte = 192
+                                lVBRMinBitrate = 192
                             Case 4 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 5 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 6 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 7 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '320
-                                lEndByte = 320
+                                lVBRMaxBitrate = 320
                             Case 1 '256
-                                lEndByte = 256
+                                lVBRMaxBitrate = 256
                             Case 2 '224
-                                lEndByte = 224
+                                lVBRMaxBitrate = 224
                             Case 3 '192
-                                lEndByte = 192
+                                lVBRMaxBitrate = 192
                             Case 4 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 5 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 6 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 7 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                         End Select
 
 
@@ -290,124 +290,124 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 6
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 7
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 6 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 7 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 6 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 7 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                         End Select
 
                     Else 'stereo 
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 320
+                                lBitrateOrQuality = 320
                             Case 1
-                                lDuration = 256
+                                lBitrateOrQuality = 256
                             Case 2
-                                lDuration = 224
+                                lBitrateOrQuality = 224
                             Case 3
-                                lDuration = 192
+                                lBitrateOrQuality = 192
                             Case 4
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 5
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 6
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 7
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 8
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '320
-                                lStartByte = 320
+                                lVBRMinBitrate = 320
                             Case 1 ''256
-                                lStartByte = 256
+                                lVBRMinBitrate = 256
                             Case 2 ''224
-                                lStartByte = 224
+                                lVBRMinBitrate = 224
                             Case 3 ''192
-                                lStartByte = 192
+                                lVBRMinBitrate = 192
                             Case 4 ''160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 5 ''128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 6 ''112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 7 ''96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 8 ''80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '320
-                                lEndByte = 320
+                                lVBRMaxBitrate = 320
                             Case 1 '256
-                                lEndByte = 256
+                                lVBRMaxBitrate = 256
                             Case 2 '224
-                                lEndByte = 224
+                                lVBRMaxBitrate = 224
                             Case 3 '192
-                                lEndByte = 192
+                                lVBRMaxBitrate = 192
                             Case 4 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 5 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 6 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 7 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 8 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                         End Select
 
 
@@ -427,95 +427,95 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 1
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 2
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 3
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 4
-                                lDuration = 40
+                                lBitrateOrQuality = 40
 
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 1 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 2 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 3 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 4 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 1 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 2 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 3 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 4 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                         End Select
 
                     Else 'stereo 
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 6
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 6 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 6 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                         End Select
 
 
@@ -535,106 +535,106 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 1
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 2
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 3
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 4
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 5
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 1 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 2 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 3 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 4 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 5 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 1 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 2 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 3 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 4 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 5 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                         End Select
 
                     Else 'stereo 
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 6
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 7
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 6 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 7 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 6 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 7 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                         End Select
 
 
@@ -654,126 +654,126 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 1
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 2
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 3
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 4
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 5
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                             Case 6
-                                lDuration = 24
+                                lBitrateOrQuality = 24
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 1 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 2 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 3 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 4 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 5 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                             Case 6 '24
-                                lStartByte = 24
+                                lVBRMinBitrate = 24
 
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 1 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 2 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 3 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 4 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 5 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                             Case 6 '24
-                                lEndByte = 24
+                                lVBRMaxBitrate = 24
                         End Select
 
                     Else 'stereo 
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 6
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 7
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 8
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 9
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 6 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 7 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 8 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 9 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
 
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 6 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 7 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 8 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 9 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                         End Select
 
                     End If
@@ -790,53 +790,53 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 1
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 2
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 3
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 4
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 5
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                             Case 6
-                                lDuration = 24
+                                lBitrateOrQuality = 24
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 1 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 2 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 3 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 4 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 5 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                             Case 6 '24
-                                lStartByte = 24
+                                lVBRMinBitrate = 24
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 1 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 2 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 3 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 4 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 5 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                             Case 6 '24
-                                lEndByte = 24
+                                lVBRMaxBitrate = 24
                         End Select
 
 
@@ -844,71 +844,71 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 6
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 7
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 8
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 9
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 6 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 7 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 8 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 9 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 6 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 7 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 8 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 9 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                         End Select
 
 
@@ -926,124 +926,124 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 1
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 2
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 3
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 4
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 5
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                             Case 6
-                                lDuration = 24
+                                lBitrateOrQuality = 24
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 1 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 2 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 3 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 4 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 5 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                             Case 6 '24
-                                lStartByte = 24
+                                lVBRMinBitrate = 24
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 1 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 2 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 3 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 4 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 5 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                             Case 6 '24
-                                lEndByte = 24
+                                lVBRMaxBitrate = 24
                         End Select
 
                     Else 'stereo 
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 6
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 7
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 8
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 9
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 6 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 7 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 8 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 9 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 6 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 7 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 8 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 9 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                         End Select
 
                     End If
@@ -1062,138 +1062,138 @@ Partial Public Class frmProgress
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 1
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 2
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 3
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 4
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 5
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                             Case 6
-                                lDuration = 24
+                                lBitrateOrQuality = 24
                             Case 7
-                                lDuration = 16
+                                lBitrateOrQuality = 16
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 1 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 2 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 3 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 4 '40
-                                lStartByte = 40
+                                lVBRMinBitrate = 40
                             Case 5 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                             Case 6 '24
-                                lStartByte = 24
+                                lVBRMinBitrate = 24
                             Case 7 '16
-                                lStartByte = 16
+                                lVBRMinBitrate = 16
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 1 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 2 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 3 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 4 '40
-                                lEndByte = 40
+                                lVBRMaxBitrate = 40
                             Case 5 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                             Case 6 '24
-                                lEndByte = 24
+                                lVBRMaxBitrate = 24
                             Case 7 '16
-                                lEndByte = 16
+                                lVBRMaxBitrate = 16
                         End Select
 
                     Else 'stereo 
 
                         Select Case frmMain.cboMP3CBR.SelectedIndex
                             Case 0
-                                lDuration = 160
+                                lBitrateOrQuality = 160
                             Case 1
-                                lDuration = 128
+                                lBitrateOrQuality = 128
                             Case 2
-                                lDuration = 112
+                                lBitrateOrQuality = 112
                             Case 3
-                                lDuration = 96
+                                lBitrateOrQuality = 96
                             Case 4
-                                lDuration = 80
+                                lBitrateOrQuality = 80
                             Case 5
-                                lDuration = 64
+                                lBitrateOrQuality = 64
                             Case 6
-                                lDuration = 56
+                                lBitrateOrQuality = 56
                             Case 7
-                                lDuration = 48
+                                lBitrateOrQuality = 48
                             Case 8
-                                lDuration = 40
+                                lBitrateOrQuality = 40
                             Case 9
-                                lDuration = 32
+                                lBitrateOrQuality = 32
                             Case 10
-                                lDuration = 24
+                                lBitrateOrQuality = 24
                             Case 11
-                                lDuration = 16
+                                lBitrateOrQuality = 16
                         End Select
 
                         Select Case frmMain.cboMP3VBRMin.SelectedIndex
                             Case 0 '160
-                                lStartByte = 160
+                                lVBRMinBitrate = 160
                             Case 1 '128
-                                lStartByte = 128
+                                lVBRMinBitrate = 128
                             Case 2 '112
-                                lStartByte = 112
+                                lVBRMinBitrate = 112
                             Case 3 '96
-                                lStartByte = 96
+                                lVBRMinBitrate = 96
                             Case 4 '80
-                                lStartByte = 80
+                                lVBRMinBitrate = 80
                             Case 5 '64
-                                lStartByte = 64
+                                lVBRMinBitrate = 64
                             Case 6 '56
-                                lStartByte = 56
+                                lVBRMinBitrate = 56
                             Case 7 '48
-                                lStartByte = 48
+                                lVBRMinBitrate = 48
                             Case 8 '32
-                                lStartByte = 32
+                                lVBRMinBitrate = 32
                             Case 9 '24
-                                lStartByte = 24
+                                lVBRMinBitrate = 24
                             Case 10 '16
-                                lStartByte = 16
+                                lVBRMinBitrate = 16
                         End Select
 
                         Select Case frmMain.cboMP3VBRMax.SelectedIndex
                             Case 0 '160
-                                lEndByte = 160
+                                lVBRMaxBitrate = 160
                             Case 1 '128
-                                lEndByte = 128
+                                lVBRMaxBitrate = 128
                             Case 2 '112
-                                lEndByte = 112
+                                lVBRMaxBitrate = 112
                             Case 3 '96
-                                lEndByte = 96
+                                lVBRMaxBitrate = 96
                             Case 4 '80
-                                lEndByte = 80
+                                lVBRMaxBitrate = 80
                             Case 5 '64
-                                lEndByte = 64
+                                lVBRMaxBitrate = 64
                             Case 6 '56
-                                lEndByte = 56
+                                lVBRMaxBitrate = 56
                             Case 7 '48
-                                lEndByte = 48
+                                lVBRMaxBitrate = 48
                             Case 8 '32
-                                lEndByte = 32
+                                lVBRMaxBitrate = 32
                             Case 9 '24
-                                lEndByte = 24
+                                lVBRMaxBitrate = 24
                             Case 10 '16
-                                lEndByte = 16
+                                lVBRMaxBitrate = 16
                         End Select
                     End If
                 End If
@@ -1212,31 +1212,31 @@ Partial Public Class frmProgress
         End Select
 
 
-        ' This runs after the sample-rate block and overwrites lDuration. In VBR mode the number
+        ' This runs after the sample-rate block and overwrites lBitrateOrQuality. In VBR mode the number
         ' after -V is therefore the quality index itself (0-9), never a kbps figure. A quality
-        ' index outside 0-9 leaves lDuration as it was.
+        ' index outside 0-9 leaves lBitrateOrQuality as it was.
         If frmMain.rbMP3VBR.Checked = True Then
             Select Case frmMain.cboMP3VBRQuality.SelectedIndex
                 Case 0
-                    lDuration = 0
+                    lBitrateOrQuality = 0
                 Case 1
-                    lDuration = 1
+                    lBitrateOrQuality = 1
                 Case 2
-                    lDuration = 2
+                    lBitrateOrQuality = 2
                 Case 3
-                    lDuration = 3
+                    lBitrateOrQuality = 3
                 Case 4
-                    lDuration = 4
+                    lBitrateOrQuality = 4
                 Case 5
-                    lDuration = 5
+                    lBitrateOrQuality = 5
                 Case 6
-                    lDuration = 6
+                    lBitrateOrQuality = 6
                 Case 7
-                    lDuration = 7
+                    lBitrateOrQuality = 7
                 Case 8
-                    lDuration = 8
+                    lBitrateOrQuality = 8
                 Case 9
-                    lDuration = 9
+                    lBitrateOrQuality = 9
             End Select
         End If
 
@@ -1270,7 +1270,7 @@ Partial Public Class frmProgress
         ' writes the file.
         ActiveSoundEditor1.EncodeFormats.FormatToUse = enumEncodingFormats.ENCODING_FORMAT_MP3
         ' The genre is fetched before the tag check so that the Then branch can clear it along
-        ' with the others. Year, track and genre are never passed through ReplaceOpenQouteString.
+        ' with the others. Year, track and genre are never passed through ReplaceQuoteString.
         strAudioInfoGenre = getVerifyInfoGenre()
 
         ' These strAudioInfo values are not declared in this method, so clearing them here also
@@ -1287,10 +1287,10 @@ Partial Public Class frmProgress
         Else
             ' The tag values are later wrapped in double quotes inside one switch string, so a
             ' double quote left inside a value would close that quoted argument early.
-            strAudioInfoAlbum = ReplaceOpenQouteString(strAudioInfoAlbum)
-            strAudioInfoArtist = ReplaceOpenQouteString(strAudioInfoArtist)
-            strAudioInfoTitle = ReplaceOpenQouteString(strAudioInfoTitle)
-            strAudioInfoComment = ReplaceOpenQouteString(strAudioInfoComment)
+            strAudioInfoAlbum = ReplaceQuoteString(strAudioInfoAlbum)
+            strAudioInfoArtist = ReplaceQuoteString(strAudioInfoArtist)
+            strAudioInfoTitle = ReplaceQuoteString(strAudioInfoTitle)
+            strAudioInfoComment = ReplaceQuoteString(strAudioInfoComment)
 
             'let open source library handle title tag (set to blank)
             'to handle autoformat, auto artist - track order, arist in title, etc.
@@ -1329,12 +1329,12 @@ Partial Public Class frmProgress
                 ' With 44100 stereo, CBR index 4 and tags on, the string starts -s 44100 --cbr -b
                 ' 160 -m s --tt "" --ta "...". Each tag value sits in double quotes so that spaces
                 ' stay inside one argument. The title is always empty at this point.
-                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --cbr -b " + lDuration.ToString + " -m " + strChannelMode.ToString + " --tt " + """" + strAudioInfoTitle + """" + " --ta " + """" + strAudioInfoArtist + """" + " --ty " + """" + strAudioInfoYear + """" + " --tl " + """" + strAudioInfoAlbum + """" + " --tn " + """" + strAudioInfoTrack + """" + " --tc " + """" + strAudioInfoComment + """" + " --tg " + """" + strAudioInfoGenre + """" + " --add-id3v2" + " --ignore-tag-errors"
+                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --cbr -b " + lBitrateOrQuality.ToString + " -m " + strChannelMode.ToString + " --tt " + """" + strAudioInfoTitle + """" + " --ta " + """" + strAudioInfoArtist + """" + " --ty " + """" + strAudioInfoYear + """" + " --tl " + """" + strAudioInfoAlbum + """" + " --tn " + """" + strAudioInfoTrack + """" + " --tc " + """" + strAudioInfoComment + """" + " --tg " + """" + strAudioInfoGenre + """" + " --add-id3v2" + " --ignore-tag-errors"
             Else
 
                 ' Untagged, the same choice gives -s 44100 --cbr -b 160 -m s. If the channel index
                 ' matched neither case, strChannelMode is Nothing, and ToString on it throws here.
-                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --cbr -b " + lDuration.ToString + " -m " + strChannelMode.ToString
+                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --cbr -b " + lBitrateOrQuality.ToString + " -m " + strChannelMode.ToString
             End If
 
 
@@ -1345,14 +1345,14 @@ Partial Public Class frmProgress
             If frmMain.chkMP3Tag.Checked = True Then
 
                 ' In VBR mode the numbers follow -V, -b and -B with no space, and the mode letter
-                ' is quoted: -s 44100 --vbr-new -V2 -b, then lStartByte, -B, then lEndByte, -m
+                ' is quoted: -s 44100 --vbr-new -V2 -b, then lVBRMinBitrate, -B, then lVBRMaxBitrate, -m
                 ' "s". The mode is joined with &, so a Nothing strChannelMode becomes an empty
                 ' string here instead of throwing.
-                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --vbr-new -V" + lDuration.ToString + " -b" + lStartByte.ToString + " -B" + lEndByte.ToString + " -m " & """" & strChannelMode & """" + " --tt " + """" + strAudioInfoTitle + """" + " --ta " + """" + strAudioInfoArtist + """" + " --ty " + """" + strAudioInfoYear + """" + " --tl " + """" + strAudioInfoAlbum + """" + " --tn " + """" + strAudioInfoTrack + """" + " --tc " + """" + strAudioInfoComment + """" + " --tg " + """" + strAudioInfoGenre + """" + " --add-id3v2" + " --ignore-tag-errors"
+                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --vbr-new -V" + lBitrateOrQuality.ToString + " -b" + lVBRMinBitrate.ToString + " -B" + lVBRMaxBitrate.ToString + " -m " & """" & strChannelMode & """" + " --tt " + """" + strAudioInfoTitle + """" + " --ta " + """" + strAudioInfoArtist + """" + " --ty " + """" + strAudioInfoYear + """" + " --tl " + """" + strAudioInfoAlbum + """" + " --tn " + """" + strAudioInfoTrack + """" + " --tc " + """" + strAudioInfoComment + """" + " --tg " + """" + strAudioInfoGenre + """" + " --add-id3v2" + " --ignore-tag-errors"
             Else
 
                 ' The untagged VBR form ends right after the quoted mode letter.
-                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --vbr-new -V" + lDuration.ToString + " -b" + lStartByte.ToString + " -B" + lEndByte.ToString + " -m " & """" & strChannelMode & """"
+                ActiveSoundEditor1.EncodeFormats.MP3.CustomString = "-s " + lSampleRate.ToString + " --vbr-new -V" + lBitrateOrQuality.ToString + " -b" + lVBRMinBitrate.ToString + " -B" + lVBRMaxBitrate.ToString + " -m " & """" & strChannelMode & """"
             End If
 
         End If

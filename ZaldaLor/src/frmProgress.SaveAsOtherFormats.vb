@@ -378,11 +378,11 @@ Partial Public Class frmProgress
             ' These fields are read with .Length below, so they must not be Nothing when tagging
             ' is on. Track, genre and year are inserted as given, with no replacement and no
             ' length limit.
-            strAudioInfoAlbum = ReplaceOpenQouteString(strAudioInfoAlbum)
-            strAudioInfoArtist = ReplaceOpenQouteString(strAudioInfoArtist)
-            strAudioInfoTitle = ReplaceOpenQouteString(strAudioInfoTitle)
-            strAudioInfoComment = ReplaceOpenQouteString(strAudioInfoComment)
-            ' Truncation runs after ReplaceOpenQouteString, so each limit applies to the replaced
+            strAudioInfoAlbum = ReplaceQuoteString(strAudioInfoAlbum)
+            strAudioInfoArtist = ReplaceQuoteString(strAudioInfoArtist)
+            strAudioInfoTitle = ReplaceQuoteString(strAudioInfoTitle)
+            strAudioInfoComment = ReplaceQuoteString(strAudioInfoComment)
+            ' Truncation runs after ReplaceQuoteString, so each limit applies to the replaced
             ' text. Mid(s, 1, n) keeps the first n characters; for example, a 100-character title
             ' keeps 95.
             If (strAudioInfoArtist.Length > 60) Then strAudioInfoArtist = Mid(strAudioInfoArtist, 1, 60)
