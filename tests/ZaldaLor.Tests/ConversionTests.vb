@@ -4,7 +4,7 @@ Imports NUnit.Framework
 <TestFixture>
 Public Class ConversionTests
     ''' <summary>
-    ''' Job 5, one case per format ID: a stereo 44,100 Hz WAV and a mono 22,050 Hz FLAC become two
+    ''' One case per format ID: a stereo 44,100 Hz WAV and a mono 22,050 Hz FLAC become two
     ''' files of that format with the saved sample rate, channels, codec and bitrate or bits, cut by
     ''' the begin/end sliders (25-75% of 4 s leaves 2 s).
     ''' </summary>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports NUnit.Framework
 
 ''' <summary>
-''' Job 7, the overwrite prompt: with chkOverwrite set, a target already in the output folder makes
+''' The overwrite prompt: with chkOverwrite set, a target already in the output folder makes
 ''' ConvertToAudio show frmOverwrite and wait for its answer. Each test converts to MP3 over old
 ''' targets (a few bytes of text, so "left alone" and "converted over" are plain to tell) and ends
 ''' only if every wait in ConvertToAudio ends.

@@ -30,7 +30,7 @@ Public Class SettingsTests
         Return text
     End Function
 
-    ''' <summary>Job 1: each of the nine buttons shows its own panel and hides the other eight.</summary>
+    ''' <summary>Each of the nine buttons shows its own panel and hides the other eight.</summary>
     <Test>
     Public Sub EachButtonShowsItsPanelAlone()
         Dim buttons() As String = {"cmdGeneral", "cmdCDRipping", "cmdMP3", "cmdM4A", "cmdAAC", "cmdWMA", "cmdOGG", "cmdWAV", "cmdFLAC"}
@@ -198,7 +198,7 @@ Public Class SettingsTests
     End Sub
 
     ''' <summary>
-    ''' Job 2: OK writes every setting to settings.ini and closes (in trial frmBuyNow shows); the next
+    ''' OK writes every setting to settings.ini and closes (in trial frmBuyNow shows); the next
     ''' start shows them all again.
     ''' </summary>
     <Test>
@@ -273,7 +273,7 @@ Public Class SettingsTests
         Next
     End Sub
 
-    ''' <summary>Job 2: Cancel closes the window (in trial frmBuyNow shows) and leaves settings.ini as it was.</summary>
+    ''' <summary>Cancel closes the window (in trial frmBuyNow shows) and leaves settings.ini as it was.</summary>
     <Test>
     Public Sub CancelClosesWithoutSaving()
         Dim program As New Program()
@@ -285,7 +285,7 @@ Public Class SettingsTests
     End Sub
 
     ''' <summary>
-    ''' Job 3: with no output folder in settings.ini LoadIni's "null" gives the default built from
+    ''' With no output folder in settings.ini LoadIni's "null" gives the default built from
     ''' the program's path; Browse, cancelled, gives C:\Converted Audio; About shows frmAbout.
     ''' </summary>
     <Test>
@@ -301,7 +301,7 @@ Public Class SettingsTests
         Assert.That(Program.Printed(text, "frmMain.Visible"), [Is].EqualTo("True"))
     End Sub
 
-    ''' <summary>Job 4: each start records the right-click entries (Permission, Command, Images) in the registry.</summary>
+    ''' <summary>Each start records the right-click entries (Permission, Command, Images) in the registry.</summary>
     <Test>
     Public Sub StartRecordsTheRightClickEntries()
         Dim program As New Program()

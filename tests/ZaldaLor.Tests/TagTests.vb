@@ -2,8 +2,8 @@ Imports System.IO
 Imports NUnit.Framework
 
 ''' <summary>
-''' Job 6, tags (the source's tags read through the Amp3dj stand-in into the encoder), and job 9,
-''' CD tracks (the CDDB answer of the stand-in drive naming folders and files).
+''' Tags (the source's tags read through the Amp3dj stand-in into the encoder), and CD tracks
+''' (the CDDB answer of the stand-in drive naming folders and files).
 ''' </summary>
 <TestFixture>
 Public Class TagTests

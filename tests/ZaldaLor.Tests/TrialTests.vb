@@ -2,7 +2,7 @@ Imports System.IO
 Imports NUnit.Framework
 
 ''' <summary>
-''' Job 8, the trial: each conversion checks the licence stand-in, which counts the free conversions
+''' The trial: each conversion checks the licence stand-in, which counts the free conversions
 ''' left down in its file in program.Machine. The tests only lower that count.
 ''' </summary>
 <TestFixture>
