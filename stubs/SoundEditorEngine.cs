@@ -20,7 +20,7 @@ namespace Stubs
         readonly Control host;
         readonly _DActiveSoundEditorEvents sink;
         readonly Formats formats = new Formats();
-        string source, loaded;
+        string source, loadedFile;
         int duration;
         Process running;
         volatile bool cancelled;
@@ -42,8 +42,8 @@ namespace Stubs
 
         public int CloseSound()
         {
-            if (loaded != null) File.Delete(loaded);
-            loaded = null;
+            if (loadedFile != null) File.Delete(loadedFile);
+            loadedFile = null;
             duration = 0;
             return 0;
         }
@@ -64,7 +64,7 @@ namespace Stubs
                     p => Post(() => sink.SoundLoadingPerc((short)p)));
                 if (ok)
                 {
-                    loaded = work;
+                    loadedFile = work;
                     duration = (int)(ParseSeconds(Probe(work, "format=duration")) * 1000);
                 }
                 else File.Delete(work);
@@ -83,9 +83,9 @@ namespace Stubs
         /// </summary>
         public int ExportToFile(int nFrequency, int nChannels, int nReserved, int nStartPosition, int nEndPosition, string strPathname)
         {
-            if (loaded == null) return (int)enumErrorCodes.ERR_SOUND_NOT_LOADED;
+            if (loadedFile == null) return (int)enumErrorCodes.ERR_SOUND_NOT_LOADED;
             string target = LocalPath(strPathname);
-            var input = new List<string> { "-i", loaded, "-map_metadata", "-1", "-ss", Seconds(nStartPosition) };
+            var input = new List<string> { "-i", loadedFile, "-map_metadata", "-1", "-ss", Seconds(nStartPosition) };
             if (nEndPosition >= 0) input.AddRange(new[] { "-to", Seconds(nEndPosition) });
             if (nFrequency > 0) input.AddRange(new[] { "-ar", nFrequency.ToString() });
             if (nChannels > 0) input.AddRange(new[] { "-ac", nChannels.ToString() });
@@ -102,11 +102,11 @@ namespace Stubs
                     // An empty title is left to the encoder, which takes the source's own: the
                     // container's, else the first stream's (Ogg keeps its tags there).
                     List<string> lame = Switches(formats.MP3.CustomString);
-                    int title = lame.IndexOf("--tt") + 1;
-                    if (title > 0 && title < lame.Count && lame[title] == "")
+                    int titleIndex = lame.IndexOf("--tt") + 1;
+                    if (titleIndex > 0 && titleIndex < lame.Count && lame[titleIndex] == "")
                     {
-                        lame[title] = Probe(source, "format_tags=title");
-                        if (lame[title] == "") lame[title] = Probe(source, "stream_tags=title").Split('\n')[0].Trim();
+                        lame[titleIndex] = Probe(source, "format_tags=title");
+                        if (lame[titleIndex] == "") lame[titleIndex] = Probe(source, "stream_tags=title").Split('\n')[0].Trim();
                     }
                     ok = Run("ffmpeg", input.Concat(new[] { "-acodec", "pcm_s16le", pcm }), total, p => perc(p / 2))
                         && Run("lame", lame.Concat(new[] { pcm, target }), 0, null);

@@ -10,7 +10,7 @@ namespace ACTIVESOUNDEDITORLib
     /// pairs.
     /// </summary>
     [ComEventInterface(typeof(_DActiveSoundEditorEvents), typeof(_DActiveSoundEditorEvents_EventProvider))]
-    [TypeLibType(((short)(16)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public interface _DActiveSoundEditorEvents_Event
     {

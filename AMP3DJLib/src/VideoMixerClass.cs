@@ -20,9 +20,9 @@ namespace AMP3DJLib
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(1)]
         public virtual extern int Create([In, ComAliasName("stdole.OLE_HANDLE")] int hWndParent, int nLeft, int nTop, int nWidth, int nHeight, [In, ComAliasName("stdole.OLE_COLOR")] uint ColorBackground);
         /// <summary>
-        /// PreserveSig=true on every member means a native failure comes back as the returned
-        /// enumErrorCodes value instead of being raised as a COMException, so callers must check
-        /// each result.
+        /// MethodImplOptions.PreserveSig on every member means a native failure comes back as the
+        /// returned enumErrorCodes value instead of being raised as a COMException, so callers must
+        /// check each result.
         /// </summary>
         [DispId(2), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
         public virtual extern enumErrorCodes Move(int nMixerUniqueId, int nLeft, int nTop, int nWidth, int nHeight);

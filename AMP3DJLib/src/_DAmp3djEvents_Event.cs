@@ -9,7 +9,7 @@ namespace AMP3DJLib
     /// event's handler delegate, and Amp3djClass exposes the same pairs.
     /// </summary>
     [ComEventInterface(typeof(_DAmp3djEvents), typeof(_DAmp3djEvents_EventProvider))]
-    [TypeLibType(((short)(16)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public interface _DAmp3djEvents_Event
     {
