@@ -64,7 +64,7 @@ Public Class frmOverwrite
 
     Private Sub cmdSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveAs.Click
         CommonDialog.Filter = strFilter
-        CommonDialog.ShowDialog()
+        If CommonDialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' Save As answers Yes with the picked path in strNewFileName.
         strNewFileName = CommonDialog.FileName
         frmMain.strNewFileName = strNewFileName

@@ -13,6 +13,7 @@ Imports System.Windows.Forms
 '''   until Form.Control.Prop=Value  waits until the property has that value
 '''   close Form                   closes the form
 '''   closedialog                  closes the newest open form that is not one of the program's
+'''   acceptdialog                 presses that form's accept button (Enter)
 ''' A form is found among the open forms by name, else as the program's default instance.
 ''' </summary>
 Module Driver
@@ -75,10 +76,14 @@ Module Driver
             Case "until"
                 Dim parts() As String = target.Split(New Char() {"="c}, 2)
                 Return Show(Find(parts(0))) = parts(1)
-            Case "closedialog"
+            Case "closedialog", "acceptdialog"
                 For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
                     If Application.OpenForms(i).GetType().Assembly IsNot GetType(ZaldaLor.frmMain).Assembly Then
-                        Application.OpenForms(i).Close()
+                        If verb = "closedialog" Then
+                            Application.OpenForms(i).Close()
+                        Else
+                            Application.OpenForms(i).AcceptButton.PerformClick()
+                        End If
                         Exit For
                     End If
                 Next

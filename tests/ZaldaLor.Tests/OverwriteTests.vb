@@ -78,10 +78,18 @@ Public Class OverwriteTests
         Dim program As Program = WithTargets("a.mp3")
         Dim chosen As String = Program.Win(Path.Combine(program.Output, "chosen.mp3"))
         Dim text As String = Convert(program, {"a.wav"}, "until frmOverwrite.Visible=True", "set frmOverwrite.CommonDialog.FileName=" & chosen,
-                                     "click frmOverwrite.cmdSaveAs", "print frmOverwrite.CommonDialog.Filter", "closedialog")
+                                     "click frmOverwrite.cmdSaveAs", "print frmOverwrite.CommonDialog.Filter", "acceptdialog")
         Assert.That(Program.Printed(text, "frmOverwrite.CommonDialog.Filter"), [Is].EqualTo("MP3 Files (*.mp3)|*.mp3"))
         Assert.That(IsOld(program, "a.mp3"), [Is].True)
         Assert.That(IsMP3(program, "chosen.mp3"), [Is].True)
+    End Sub
+
+    ''' <summary>Save As cancelled keeps the prompt open; Skip then leaves the target.</summary>
+    <Test>
+    Public Sub CancelledSaveAsKeepsThePrompt()
+        Dim program As Program = WithTargets("a.mp3")
+        Convert(program, {"a.wav"}, "until frmOverwrite.Visible=True", "click frmOverwrite.cmdSaveAs", "closedialog", "click frmOverwrite.cmdSkip")
+        Assert.That(IsOld(program, "a.mp3"), [Is].True)
     End Sub
 
     ''' <summary>The "don't ask again" box answers Yes All and saves the overwrite prompt as off.</summary>
