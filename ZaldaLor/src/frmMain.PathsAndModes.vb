@@ -43,7 +43,6 @@ Partial Public Class frmMain
     Dim intLoop As Integer
     Dim varReturn As Object
     Dim strTemp As String
-    Dim strTemp1 As String
 
     Select Case WhichPart
       Case "ExtOnly"
@@ -82,8 +81,7 @@ Partial Public Class frmMain
         End If
       Case "PathOnly"
         ' The result keeps its trailing backslash, so "C:\x\song.mp3" gives "C:\x\".
-        strTemp1 = FilePart(FullPath, "NameExt")
-        FilePart = Replace(FullPath, strTemp1, "")
+        FilePart = Replace(FullPath, FilePart(FullPath, "NameExt"), "")
     End Select
 
   End Function
