@@ -398,6 +398,7 @@ Partial Public Class frmProgress
 			lCutBegin = 0
 			lCutEnd = -1
 		End If
+		If frmMain.EdCutEnd.Value = 100 Then lCutEnd = -1
 		If frmMain.EdCutBegin.Value > 0 Then
 			' The percentage is scaled by the sound duration, in the same units. For example, a
 			' duration of 200000 with begin 25 gives 50000. Option Strict Off rounds the Double

@@ -1250,6 +1250,7 @@ Partial Public Class frmProgress
             lCutBegin = 0
             lCutEnd = -1
         End If
+        If frmMain.EdCutEnd.Value = 100 Then lCutEnd = -1
 
         'calculate cut begining if cut begining is set
         If frmMain.EdCutBegin.Value > 0 Then

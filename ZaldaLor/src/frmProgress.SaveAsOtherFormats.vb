@@ -350,6 +350,7 @@ Partial Public Class frmProgress
             ll_starttime = 0
             ll_endtime = -1
         End If
+        If frmMain.EdCutEnd.Value = 100 Then ll_endtime = -1
         If frmMain.EdCutBegin.Value > 0 Then
             ' Start is the duration times Begin/100. "/" is floating-point division, so small
             ' percentages don't drop to zero. The result is stored in a Long using VB's
@@ -429,6 +430,7 @@ Partial Public Class frmProgress
             ll_starttime = 0
             ll_endtime = -1
         End If
+        If frmMain.EdCutEnd.Value = 100 Then ll_endtime = -1
         If frmMain.EdCutBegin.Value > 0 Then
             ll_starttime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutBegin.Value / 100)
         End If
@@ -573,6 +575,7 @@ Partial Public Class frmProgress
             ll_starttime = 0
             ll_endtime = -1
         End If
+        If frmMain.EdCutEnd.Value = 100 Then ll_endtime = -1
         If frmMain.EdCutBegin.Value > 0 Then
             ll_starttime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutBegin.Value / 100)
         End If
@@ -598,6 +601,7 @@ Partial Public Class frmProgress
             ll_starttime = 0
             ll_endtime = -1
         End If
+        If frmMain.EdCutEnd.Value = 100 Then ll_endtime = -1
         If frmMain.EdCutBegin.Value > 0 Then
             ll_starttime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutBegin.Value / 100)
         End If
@@ -639,6 +643,7 @@ Partial Public Class frmProgress
             ll_starttime = 0
             ll_endtime = -1
         End If
+        If frmMain.EdCutEnd.Value = 100 Then ll_endtime = -1
         If frmMain.EdCutBegin.Value > 0 Then
             ll_starttime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutBegin.Value / 100)
         End If
@@ -669,6 +674,7 @@ Partial Public Class frmProgress
             ll_starttime = 0
             ll_endtime = -1
         End If
+        If frmMain.EdCutEnd.Value = 100 Then ll_endtime = -1
         If frmMain.EdCutBegin.Value > 0 Then
             ll_starttime = ActiveSoundEditor1.GetSoundDuration * (frmMain.EdCutBegin.Value / 100)
         End If

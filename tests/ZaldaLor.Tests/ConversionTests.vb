@@ -38,6 +38,25 @@ Public Class ConversionTests
     End Sub
 
     ''' <summary>
+    ''' A begin above 0 with the end left at 100 trims the start only: 25% off 4 s leaves the
+    ''' last 3 s.
+    ''' </summary>
+    <TestCase(100, "mp3")>
+    <TestCase(1, "m4a")>
+    <TestCase(11, "wma")>
+    <TestCase(10, "ogg")>
+    <TestCase(12, "wav")>
+    <TestCase(3, "flac")>
+    <TestCase(5, "au")>
+    <TestCase(4, "aiff")>
+    Public Sub TrimmingOnlyTheBeginKeepsTheSoundToItsEnd(ByVal id As Integer, ByVal extension As String)
+        Dim program As New Program()
+        program.SetIni("General", "EdCutBegin", "25")
+        program.Run(id & "," & program.List(program.Audio("a.wav", 4)))
+        Assert.That(CDbl(Program.Probe(Path.Combine(program.Output, "a." & extension))("duration")), [Is].EqualTo(3).Within(0.15))
+    End Sub
+
+    ''' <summary>
     ''' MP3 VBR: the VBR minimum and maximum bound the bitrate (96-112 kbps here; unbounded, -V5
     ''' gives ~47 kbps for the tone and ~125 kbps for the noise).
     ''' </summary>
